@@ -1,0 +1,52 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 艦艇性能変更TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents 艦艇性能変更TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents 艦艇性能変更TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents 艦艇性能変更TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents 艦艇性能変更TextBox0 As System.Windows.Forms.TextBox
+    Friend WithEvents 艦艇性能変更PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents 艦艇性能変更TextBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents 艦艇性能変更TextBox18 As System.Windows.Forms.TextBox
+    Friend WithEvents 艦艇性能変更TextBox17 As System.Windows.Forms.TextBox
+    Friend WithEvents 艦艇性能変更TextBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents 艦艇性能変更RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents 艦艇性能変更RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents 艦艇性能変更RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents 艦艇性能変更RadioButton0 As System.Windows.Forms.RadioButton
+    Friend WithEvents 艦艇性能変更GroupBox0 As System.Windows.Forms.GroupBox
+    Friend WithEvents 艦艇性能変更TextBox19 As System.Windows.Forms.TextBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents 編集EToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 潜水艦設定ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 航空機性能変更PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents 艦艇性能変更TextBox21 As System.Windows.Forms.TextBox
+    Friend WithEvents 艦艇性能変更TextBox20 As System.Windows.Forms.TextBox
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents 天候選択アドレスTextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents 天候選択アドレスTextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機性能変更ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WildSettingOnMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 対潜設定offToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 魚雷設定offToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 航空機搭載機数設定offToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents 航空機生産GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents 航空機生産TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産Line0Box2 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産TextBox17 As System.Windows.Forms.TextBox
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,49 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 航空機生産Line14Box0 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産Line13Box0 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産Line12Box0 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産Line11Box0 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産Line10Box0 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産Line9Box0 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産Line7Box0 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産Line6Box0 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産Line5Box0 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産Line4Box0 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産Line3Box0 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産Line2Box0 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産Line1Box0 As System.Windows.Forms.TextBox
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents 航空機生産地選択RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents 航空機生産地選択RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents 航空機生産GroupBox0 As System.Windows.Forms.GroupBox
+    Friend WithEvents 航空機生産TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents 航空機生産TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents 航空機生産TextBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents 航空機生産TextBox0 As System.Windows.Forms.TextBox
+End Class
