@@ -1153,6 +1153,40 @@ Partial Public Class MainForm
         End If
 
     End Sub
+    '-------------------------------------------------------------------------------------
+    ''' <summary>
+    ''' The other 29 cells work as the handlers above; the label name gives the column X and row Y, and the flag slot
+    ''' Y * 8 + X holds slot + 1.
+    ''' </summary>
+    Private Sub 天候選択_Label_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+        天候選択31_Label.Click, 天候選択41_Label.Click, 天候選択51_Label.Click, 天候選択61_Label.Click, _
+        天候選択71_Label.Click, 天候選択02_Label.Click, 天候選択12_Label.Click, 天候選択22_Label.Click, _
+        天候選択32_Label.Click, 天候選択42_Label.Click, 天候選択52_Label.Click, 天候選択62_Label.Click, _
+        天候選択72_Label.Click, 天候選択03_Label.Click, 天候選択13_Label.Click, 天候選択23_Label.Click, _
+        天候選択33_Label.Click, 天候選択43_Label.Click, 天候選択53_Label.Click, 天候選択63_Label.Click, _
+        天候選択73_Label.Click, 天候選択04_Label.Click, 天候選択14_Label.Click, 天候選択24_Label.Click, _
+        天候選択34_Label.Click, 天候選択44_Label.Click, 天候選択54_Label.Click, 天候選択64_Label.Click, _
+        天候選択74_Label.Click
+
+        Dim 天候選択_Label As Label = CType(sender, Label)
+        Dim x As Integer = CInt(天候選択_Label.Name.Substring(4, 1))
+        Dim y As Integer = CInt(天候選択_Label.Name.Substring(5, 1))
+        Dim 選択フォーム As New 天候選択フォームver003()
+        選択フォーム.Opener = Me
+        選択フォーム.FormNumber = 1
+        選択フォーム.入力以前の文字 = 天候選択_Label.Text
+
+        If 選択フォーム.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
+            Dim x修正 As Integer
+            x修正 = 天候文字位置修正(x, 入力文字)
+            天候選択_Label.Left = x修正
+            天候選択_Label.Text = 入力文字
+            天候選択_Label.BackColor = Color.Red
+            天候選択表示数値変更フラッグ = 1
+            天候文字変更フラッグ格納庫(y * 8 + x) = y * 8 + x + 1
+        End If
+
+    End Sub
 
 #End Region
 

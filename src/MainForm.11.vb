@@ -338,6 +338,27 @@ Partial Public Class MainForm
         SaveData(書き込みアドレス) = スイッチデータ
     End Sub
 
+    ''' <summary>
+    ''' The cell with label digits XY (X = 行数 0-7, Y = 列数 0-4) is read by 天候文字セット at 天候アドレス + 2 * (Y * 8 + X).
+    ''' </summary>
+    Private Function 天候データアドレス計算(ByVal 行数 As Integer, ByVal 列数 As Integer) As Integer
+        Return 天候アドレス + 2 * (列数 * 8 + 行数)
+    End Function
+
+    ''' <summary>
+    ''' The row of 天候レベル for a name, the inverse of 天候文字データ変換作業.
+    ''' </summary>
+    Private Function 天候データインデックス計算(ByVal 天候名 As String) As Integer
+        Return Array.IndexOf(New String() {"晴天", "雨", "豪雨", "スコール", "霧", "雪", "吹雪", "台風", "しけ"}, 天候名)
+    End Function
+
+    ''' <summary>
+    ''' Writes a cell as the little-endian 16-bit value that 天候文字リード reads.
+    ''' </summary>
+    Private Sub 天候データ書き込み(ByVal アドレス As Integer, ByVal データ As Integer)
+        データ２バイトライト(アドレス, データ)
+    End Sub
+
 #End Region
 
 
@@ -624,6 +645,40 @@ Partial Public Class MainForm
     Private Sub 天候表示スイッチCheckBox_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles 天候表示スイッチCheckBox.MouseEnter
         TextBoxバックカラー1 = 天候表示スイッチCheckBox.BackColor
         天候表示スイッチCheckBox.BackColor = Color.GreenYellow
+    End Sub
+
+    ''' <summary>
+    ''' A click sets the switch variable that 天候データ変更 writes, and marks the change against its initial state as
+    ''' 艦艇性能変更CheckBox1_CheckedChanged does for the same-class switch.
+    ''' </summary>
+    Private Sub 天候作動スイッチCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 天候作動スイッチCheckBox.CheckedChanged
+        天候作動スイッチ = If(天候作動スイッチCheckBox.Checked, 1, 0)
+        天候スイッチ変更表示(天候作動スイッチCheckBox, 天候作動スイッチ初期状態 <> 天候作動スイッチ)
+    End Sub
+
+    ''' <summary>
+    ''' The display switch also picks the map image as 天候スイッチ初期設定 does.
+    ''' </summary>
+    Private Sub 天候表示スイッチCheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 天候表示スイッチCheckBox.CheckedChanged
+        天候表示スイッチ = If(天候表示スイッチCheckBox.Checked, 1, 0)
+        天候スイッチ変更表示(天候表示スイッチCheckBox, 天候表示スイッチ初期状態 <> 天候表示スイッチ)
+        If 天候表示スイッチ = 0 Then
+            PictureBox1.BackgroundImage = If(太平洋マップ = 0, My.Resources.天候0_65per, My.Resources.天候_西海岸マップ_0_65per)
+        Else
+            PictureBox1.BackgroundImage = If(太平洋マップ = 0, My.Resources.天候65per2, My.Resources.天候_西海岸マップ_1_65per)
+        End If
+    End Sub
+
+    Private Sub 天候スイッチ変更表示(ByVal スイッチ As CheckBox, ByVal 変更 As Boolean)
+        ' Moving back to the initial state leaves the flag as it was, so other pending changes stay.
+        If 変更 Then
+            天候選択表示数値変更フラッグ = 1
+            スイッチ.BackColor = Color.Red
+            TextBoxバックカラー1 = Color.Red
+        Else
+            スイッチ.BackColor = CType(フォームバックカラー, Color)
+            TextBoxバックカラー1 = フォームバックカラー
+        End If
     End Sub
 #End Region
 

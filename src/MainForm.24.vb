@@ -309,7 +309,7 @@ Partial Public Class MainForm
         Call 艦艇性能変更受付拒否解除()
         Me.艦艇性能変更CheckBox0.Checked = False
         Me.艦艇性能変更ComboBox2.DropDownStyle = ComboBoxStyle.Simple
-        Call 航空機性能変更画面クリア()
+        Call 艦艇性能変更画面クリア()
         ' -1 means no ship type is chosen, and every radio button is cleared to match.
         Me.艦艇性能変更タイプセレクト = -1
         Me.艦艇性能変更RadioButton0.Checked = False

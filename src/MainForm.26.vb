@@ -404,45 +404,143 @@ Partial Public Class MainForm
         End If
         If 艦艇性能変更ComboBox1.SelectedIndex <> -1 Then
             If 艦艇性能変更表示数値変更フラッグ = 1 Then
-                艦艇性能変更画面クリア()
-                Dim クラス名読み込みインデックス As Integer
-                クラス名読み込みインデックス = 艦艇性能変更インデックスバッファ(1, 艦艇性能変更ComboBox1.SelectedIndex)
-
-                Select Case 艦艇性能変更タイプセレクト
-                    Case 0
-                        艦艇性能変更画面表示()
-                        艦艇性能変更TextBox15.Text = 日本軍タイプ空母(1, 艦艇性能変更インデックスバッファ(1, 艦艇性能変更ComboBox1.SelectedIndex))
-                        ' When the flag is 1, each silhouette file must exist; Image.FromFile
-                        ' throws FileNotFoundException for a missing file.
-                        If 艦艇シルエットデータ確認フラッグ = 1 Then
-                            艦艇性能変更PictureBox.BackgroundImage = Image.FromFile(自身のパス + "\艦艇シルエット\空母\空母" & クラス名読み込みインデックス & ".jpg")
-                        End If
-                    Case 1
-                        艦艇性能変更画面表示()
-                        艦艇性能変更TextBox15.Text = 日本軍タイプ戦闘艦(1, 艦艇性能変更インデックスバッファ(1, 艦艇性能変更ComboBox1.SelectedIndex))
-
-                        If 艦艇シルエットデータ確認フラッグ = 1 Then
-                            艦艇性能変更PictureBox.BackgroundImage = Image.FromFile(自身のパス + "\艦艇シルエット\戦闘艦\戦闘艦" & クラス名読み込みインデックス & ".jpg")
-                        End If
-                    Case 2
-                        艦艇性能変更潜水艦画面表示()
-                        艦艇性能変更TextBox15.Text = 日本軍タイプ潜水艦(1, 艦艇性能変更インデックスバッファ(1, 艦艇性能変更ComboBox1.SelectedIndex))
-
-                        If 艦艇シルエットデータ確認フラッグ = 1 Then
-                            艦艇性能変更PictureBox.BackgroundImage = Image.FromFile(自身のパス + "\艦艇シルエット\潜水艦\潜水艦" & クラス名読み込みインデックス & ".jpg")
-                        End If
-                    Case 3
-                        艦艇性能変更画面表示()
-                        艦艇性能変更TextBox15.Text = 日本軍タイプ商船(1, 艦艇性能変更インデックスバッファ(1, 艦艇性能変更ComboBox1.SelectedIndex))
-
-                        If 艦艇シルエットデータ確認フラッグ = 1 Then
-                            艦艇性能変更PictureBox.BackgroundImage = Image.FromFile(自身のパス + "\艦艇シルエット\商船\商船" & クラス名読み込みインデックス & ".jpg")
-                        End If
-                End Select
+                艦艇性能変更クラス表示()
                 艦艇性能変更受付拒否解除()
             End If
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Choosing a class shows it as discard does for the selected class.
+    ''' </summary>
+    Private Sub 艦艇性能変更ComboBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles 艦艇性能変更ComboBox1.SelectedIndexChanged
+        If 艦艇性能変更ComboBox1.SelectedIndex <> -1 Then
+            艦艇性能変更クラス表示()
+        End If
+    End Sub
+
+    Private Sub 艦艇性能変更クラス表示()
+        艦艇性能変更画面クリア()
+        Dim クラス名読み込みインデックス As Integer
+        クラス名読み込みインデックス = 艦艇性能変更インデックスバッファ(1, 艦艇性能変更ComboBox1.SelectedIndex)
+
+        Select Case 艦艇性能変更タイプセレクト
+            Case 0
+                艦艇性能変更画面表示()
+                艦艇性能変更TextBox15.Text = 日本軍タイプ空母(1, 艦艇性能変更インデックスバッファ(1, 艦艇性能変更ComboBox1.SelectedIndex))
+                ' When the flag is 1, each silhouette file must exist; Image.FromFile
+                ' throws FileNotFoundException for a missing file.
+                If 艦艇シルエットデータ確認フラッグ = 1 Then
+                    艦艇性能変更PictureBox.BackgroundImage = Image.FromFile(自身のパス + "\艦艇シルエット\空母\空母" & クラス名読み込みインデックス & ".jpg")
+                End If
+            Case 1
+                艦艇性能変更画面表示()
+                艦艇性能変更TextBox15.Text = 日本軍タイプ戦闘艦(1, 艦艇性能変更インデックスバッファ(1, 艦艇性能変更ComboBox1.SelectedIndex))
+
+                If 艦艇シルエットデータ確認フラッグ = 1 Then
+                    艦艇性能変更PictureBox.BackgroundImage = Image.FromFile(自身のパス + "\艦艇シルエット\戦闘艦\戦闘艦" & クラス名読み込みインデックス & ".jpg")
+                End If
+            Case 2
+                艦艇性能変更潜水艦画面表示()
+                艦艇性能変更TextBox15.Text = 日本軍タイプ潜水艦(1, 艦艇性能変更インデックスバッファ(1, 艦艇性能変更ComboBox1.SelectedIndex))
+
+                If 艦艇シルエットデータ確認フラッグ = 1 Then
+                    艦艇性能変更PictureBox.BackgroundImage = Image.FromFile(自身のパス + "\艦艇シルエット\潜水艦\潜水艦" & クラス名読み込みインデックス & ".jpg")
+                End If
+            Case 3
+                艦艇性能変更画面表示()
+                艦艇性能変更TextBox15.Text = 日本軍タイプ商船(1, 艦艇性能変更インデックスバッファ(1, 艦艇性能変更ComboBox1.SelectedIndex))
+
+                If 艦艇シルエットデータ確認フラッグ = 1 Then
+                    艦艇性能変更PictureBox.BackgroundImage = Image.FromFile(自身のパス + "\艦艇シルエット\商船\商船" & クラス名読み込みインデックス & ".jpg")
+                End If
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Reads the chosen class's 31-byte record (carrier, warship, merchant) into the boxes and every 入力値 that
+    ''' 艦艇性能データ変更 writes back. Packed bytes are kept whole and shown decoded.
+    ''' </summary>
+    Private Sub 艦艇性能変更画面表示()
+        Dim adr As Integer = 艦艇性能変更クラスアドレスセット()
+        艦艇性能変更重油入力値 = 数値４バイトリード(adr + &H10)
+        艦艇性能変更燃費入力値 = 数値２バイトリード(adr + &H14)
+        艦艇性能変更航続距離入力値 = 数値２バイトリード(adr + &H16)
+        艦艇性能変更移動入力値 = SaveData(adr + &H1B)
+        艦艇性能変更速力入力値 = SaveData(adr + &H1A)
+        艦艇性能変更規模入力値 = 数値２バイトリード(adr + &H18)
+        艦艇性能変更対艦攻入力値 = SaveData(adr + &H2)
+        艦艇性能変更対空攻入力値 = SaveData(adr + &H3)
+        艦艇性能変更対艦防入力値 = SaveData(adr + &H4)
+        艦艇性能変更対潜対空防入力値 = SaveData(adr + &H5)
+        艦艇性能変更魚雷入力値 = SaveData(adr + &H6)
+        艦艇性能変更航空機搭載機数1入力値 = SaveData(adr + &H6)
+        艦艇性能変更航空機搭載機数2入力値 = SaveData(adr + &H7)
+        艦艇性能変更整備力入力値 = 数値２バイトリード(adr + &H1C)
+        艦艇性能変更ガソリン入力値 = 数値２バイトリード(adr + &HE)
+        艦艇性能変更TextBox6.Text = 艦艇性能変更対艦攻入力値
+        艦艇性能変更TextBox7.Text = 艦艇性能変更対艦防入力値
+        艦艇性能変更TextBox8.Text = 艦艇性能変更対空攻入力値
+        艦艇性能変更TextBox9.Text = 艦艇性能変更対潜対空防入力値 And &HF3
+        艦艇性能変更TextBox10.Text = (艦艇性能変更対潜対空防入力値 And &HC) >> 2
+        艦艇性能変更TextBox11.Text = 艦艇性能変更魚雷入力値 And &H7F
+        艦艇性能変更TextBox14.Text = ((艦艇性能変更航空機搭載機数2入力値 And &H7F) * 2) + (艦艇性能変更航空機搭載機数1入力値 >> 7)
+        艦艇性能変更共通値表示()
+    End Sub
+
+    ''' <summary>
+    ''' Reads the chosen submarine class's 21-byte record; the word at +0 packs 魚雷 (bits 2-8), 対潜 (bits 9-12) and
+    ''' 搭載機数 (bits 13-14).
+    ''' </summary>
+    Private Sub 艦艇性能変更潜水艦画面表示()
+        Dim adr As Integer = 艦艇性能変更クラスアドレスセット()
+        艦艇性能変更魚雷対潜入力値 = 数値２バイトリード(adr)
+        艦艇性能変更ガソリン入力値 = 数値２バイトリード(adr + &H4)
+        艦艇性能変更重油入力値 = 数値４バイトリード(adr + &H6)
+        艦艇性能変更燃費入力値 = 数値２バイトリード(adr + &HA)
+        艦艇性能変更航続距離入力値 = 数値２バイトリード(adr + &HC)
+        艦艇性能変更規模入力値 = 数値２バイトリード(adr + &HE)
+        艦艇性能変更速力入力値 = SaveData(adr + &H10)
+        艦艇性能変更移動入力値 = SaveData(adr + &H11)
+        艦艇性能変更整備力入力値 = 数値２バイトリード(adr + &H12)
+        艦艇性能変更TextBox10.Text = (艦艇性能変更魚雷対潜入力値 And &H1E00) >> 9
+        艦艇性能変更TextBox11.Text = (艦艇性能変更魚雷対潜入力値 And &H1FC) >> 2
+        艦艇性能変更TextBox14.Text = (艦艇性能変更魚雷対潜入力値 And &H6000) >> 13
+        艦艇性能変更共通値表示()
+    End Sub
+
+    ''' <summary>
+    ''' The record address of the chosen class, kept for the writers in 艦艇性能変更クラス名動的インデックス.
+    ''' </summary>
+    Private Function 艦艇性能変更クラスアドレスセット() As Integer
+        艦艇性能変更クラス名動的インデックス = 艦艇性能変更インデックスバッファ(0, 艦艇性能変更ComboBox1.SelectedIndex)
+        艦艇性能変更TextBox17.Text = Hex(艦艇性能変更クラス名動的インデックス)
+        艦艇性能変更TextBox18.Text = 艦艇性能変更インデックスバッファ(1, 艦艇性能変更ComboBox1.SelectedIndex)
+        Return 艦艇性能変更クラス名動的インデックス
+    End Function
+
+    Private Sub 艦艇性能変更共通値表示()
+        艦艇性能変更TextBox0.Text = 艦艇性能変更重油入力値
+        艦艇性能変更TextBox1.Text = 艦艇性能変更燃費入力値
+        艦艇性能変更TextBox2.Text = 艦艇性能変更航続距離入力値
+        艦艇性能変更TextBox3.Text = 艦艇性能変更移動入力値
+        艦艇性能変更TextBox4.Text = 艦艇性能変更速力入力値
+        艦艇性能変更TextBox5.Text = 艦艇性能変更規模入力値
+        艦艇性能変更TextBox12.Text = 艦艇性能変更整備力入力値
+        艦艇性能変更TextBox13.Text = 艦艇性能変更ガソリン入力値
+    End Sub
+
+    ''' <summary>
+    ''' The build speed is a u16 at the address 艦船建造速度データ変更 writes.
+    ''' </summary>
+    Private Sub 艦船建造速度表示()
+        Dim w1 As Integer
+        w1 = 艦船建造速度スイッチオリジナルアドレス + データ増加変動第1エリア + データ増加変動第2エリア + データ増加変動第3エリア + データ増加変動第4エリア
+        艦艇性能変更TextBox20.Text = Hex(w1)
+        艦艇性能変更艦船建造速度入力値 = 数値２バイトリード(w1)
+        艦艇性能変更TextBox19.Text = 艦艇性能変更艦船建造速度入力値
+        艦艇性能変更TextBox19.BackColor = Color.White
     End Sub
 
     ''' <summary>
@@ -540,7 +638,8 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub 艦艇性能変更魚雷データ変更()
-        データ１バイトライト(艦艇性能変更クラス名動的インデックス + &H6, 艦艇性能変更魚雷入力値)
+        ' Bit 7 of +6 is the low bit of the aircraft count, set in 航空機搭載機数1入力値.
+        データ１バイトライト(艦艇性能変更クラス名動的インデックス + &H6, (艦艇性能変更魚雷入力値 And &H7F) Or (艦艇性能変更航空機搭載機数1入力値 And &H80))
     End Sub
 
     Private Sub 艦艇性能変更整備力データ変更()

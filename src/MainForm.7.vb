@@ -400,7 +400,7 @@ Partial Public Class MainForm
         Dim 食料MAX As Integer
         食料MAX = 999999
         食料 = (数値４バイトリード(根拠地インデックス + 310))
-        タブ１表示("", 食料, 食料MAX)
+        タブ１表示("食料TextBox", 食料, 食料MAX)
         食料入力値 = 食料
     End Sub
     Private Sub 原油表示()
@@ -408,7 +408,7 @@ Partial Public Class MainForm
         Dim 原油MAX As Integer
         原油MAX = 999999
         原油 = (数値４バイトリード(根拠地インデックス + 294))
-        タブ１表示("", 原油, 原油MAX)
+        タブ１表示("原油TextBox", 原油, 原油MAX)
         原油入力値 = 原油
     End Sub
     Private Sub 鉄鉱石表示()
@@ -416,7 +416,7 @@ Partial Public Class MainForm
         Dim 鉄鉱石MAX As Integer
         鉄鉱石MAX = 999999
         鉄鉱石 = (数値４バイトリード(根拠地インデックス + 298))
-        タブ１表示("", 鉄鉱石, 鉄鉱石MAX)
+        タブ１表示("鉄鉱石TextBox", 鉄鉱石, 鉄鉱石MAX)
         鉄鉱石入力値 = 鉄鉱石
     End Sub
 
@@ -425,7 +425,7 @@ Partial Public Class MainForm
         Dim ボーキサイトMAX As Integer
         ボーキサイトMAX = 999999
         ボーキサイト = (数値４バイトリード(根拠地インデックス + 306))
-        タブ１表示("", ボーキサイト, ボーキサイトMAX)
+        タブ１表示("ボーキサイトTextBox", ボーキサイト, ボーキサイトMAX)
         ボーキサイト入力値 = ボーキサイト
     End Sub
 
@@ -434,7 +434,7 @@ Partial Public Class MainForm
         Dim 石炭MAX As Integer
         石炭MAX = 999999
         石炭 = (数値４バイトリード(根拠地インデックス + 302))
-        タブ１表示("", 石炭, 石炭MAX)
+        タブ１表示("石炭TextBox", 石炭, 石炭MAX)
         石炭入力値 = 石炭
     End Sub
 
@@ -443,7 +443,7 @@ Partial Public Class MainForm
         Dim 弾薬MAX As Integer
         弾薬MAX = 999999
         弾薬 = (数値４バイトリード(根拠地インデックス + 322))
-        タブ１表示("", 弾薬, 弾薬MAX)
+        タブ１表示("弾薬TextBox", 弾薬, 弾薬MAX)
         弾薬入力値 = 弾薬
 
     End Sub
@@ -453,7 +453,7 @@ Partial Public Class MainForm
         Dim 重油MAX As Integer
         重油MAX = 999999
         重油 = (数値４バイトリード(根拠地インデックス + 326))
-        タブ１表示("", 重油, 重油MAX)
+        タブ１表示("重油TextBox", 重油, 重油MAX)
         重油入力値 = 重油
     End Sub
 
@@ -462,7 +462,7 @@ Partial Public Class MainForm
         Dim ガソリンMAX As Integer
         ガソリンMAX = 999999
         ガソリン = (数値４バイトリード(根拠地インデックス + 330))
-        タブ１表示("", ガソリン, ガソリンMAX)
+        タブ１表示("ガソリンTextBox", ガソリン, ガソリンMAX)
         ガソリン入力値 = ガソリン
     End Sub
 
@@ -471,7 +471,7 @@ Partial Public Class MainForm
         Dim 鉄MAX As Integer
         鉄MAX = 999999
         鉄 = (数値４バイトリード(根拠地インデックス + 314))
-        タブ１表示("", 鉄, 鉄MAX)
+        タブ１表示("鉄TextBox", 鉄, 鉄MAX)
         鉄入力値 = 鉄
     End Sub
 
@@ -480,7 +480,7 @@ Partial Public Class MainForm
         Dim アルミMAX As Integer
         アルミMAX = 999999
         アルミ = (数値４バイトリード(根拠地インデックス + 318))
-        タブ１表示("", アルミ, アルミMAX)
+        タブ１表示("アルミTextBox", アルミ, アルミMAX)
         アルミ入力値 = アルミ
     End Sub
 
@@ -493,7 +493,7 @@ Partial Public Class MainForm
         練度MAX = 9999
 
         練度 = 数値２バイトリード(根拠地インデックス + 340)
-        タブ１表示("", 練度, 練度MAX)
+        タブ１表示("戦闘機練度４TextBox", 練度, 練度MAX)
         戦闘機練度４入力値 = 練度
     End Sub
     Private Sub 戦闘機練度３表示()
@@ -503,7 +503,7 @@ Partial Public Class MainForm
         練度MAX = 9999
 
         練度 = 数値２バイトリード(根拠地インデックス + 338)
-        タブ１表示("", 練度, 練度MAX)
+        タブ１表示("戦闘機練度３TextBox", 練度, 練度MAX)
         戦闘機練度３入力値 = 練度
     End Sub
     Private Sub 戦闘機練度２表示()
@@ -513,7 +513,7 @@ Partial Public Class MainForm
         練度MAX = 9999
 
         練度 = 数値２バイトリード(根拠地インデックス + 336)
-        タブ１表示("", 練度, 練度MAX)
+        タブ１表示("戦闘機練度２TextBox", 練度, 練度MAX)
         戦闘機練度２入力値 = 練度
     End Sub
     Private Sub 戦闘機練度１表示()
@@ -524,7 +524,7 @@ Partial Public Class MainForm
 
         練度MAX = 9999
 
-        タブ１表示("", 練度, 練度MAX)
+        タブ１表示("戦闘機練度１TextBox", 練度, 練度MAX)
         戦闘機練度１入力値 = 練度
     End Sub
 
@@ -535,7 +535,7 @@ Partial Public Class MainForm
         練度MAX = 9999
 
         練度 = 数値２バイトリード(根拠地インデックス + 348)
-        タブ１表示("", 練度, 練度MAX)
+        タブ１表示("爆撃機練度４TextBox", 練度, 練度MAX)
         爆撃機練度４入力値 = 練度
     End Sub
     Private Sub 爆撃機練度３表示()
@@ -545,7 +545,7 @@ Partial Public Class MainForm
         練度MAX = 9999
 
         練度 = 数値２バイトリード(根拠地インデックス + 346)
-        タブ１表示("", 練度, 練度MAX)
+        タブ１表示("爆撃機練度３TextBox", 練度, 練度MAX)
         爆撃機練度３入力値 = 練度
     End Sub
     Private Sub 爆撃機練度２表示()
@@ -555,7 +555,7 @@ Partial Public Class MainForm
         練度MAX = 9999
 
         練度 = 数値２バイトリード(根拠地インデックス + 344)
-        タブ１表示("", 練度, 練度MAX)
+        タブ１表示("BomberProficiency2TextBox", 練度, 練度MAX)
         爆撃機練度２入力値 = 練度
     End Sub
     Private Sub 爆撃機練度１表示()
@@ -565,7 +565,7 @@ Partial Public Class MainForm
         練度MAX = 9999
 
         練度 = 数値２バイトリード(根拠地インデックス + 342)
-        タブ１表示("", 練度, 練度MAX)
+        タブ１表示("BomberProficiency1TextBox", 練度, 練度MAX)
         爆撃機練度１入力値 = 練度
     End Sub
 

@@ -51,9 +51,6 @@ Partial Public Class MainForm
     Public シナリオ名 As String
     Public オープンファイル名 As String
     Public セーブファイル名 As String
-    Public バイト２ As Byte
-    Public バイト３ As Byte
-    Public バイト４ As Byte
     Public 根拠地セレクト_インデックス As Integer
     ''' <summary>
     ''' SaveData and the file size fields are Int32-based. Array indexes and these sizes cap at
@@ -66,11 +63,6 @@ Partial Public Class MainForm
     Public 航空機名動的インデックス As Integer
     Public 索敵基地名回答 As String                '根拠地索敵ライン根拠地リスト用　根拠地名信頼データ
     Public 索敵ライン増加数回答 As Integer     '根拠地索敵ライン根拠地リスト用　根拠地増加数信頼データ
-    Public 日本軍同型艦データオリジナルアドレス
-    Public 連合軍艦艇データオリジナルアドレス
-    Public 連合軍艦隊データオリジナルアドレス
-    Public 連合軍潜水艦隊データオリジナルアドレス
-    Public 航空機開発終了フラッグデータエリア陸軍機オリジナルアドレス
     Public ControlName As String             'フォーム上の発見タブ要素名
     Public PageName As String                'タブの名前が入っている
     ''' <summary>

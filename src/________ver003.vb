@@ -587,9 +587,9 @@ Public Class 数値入力フォームver003
 
                     If (泊地無限フラッグ = 254) Then
 
-                        ' The new value may not be lower than the sum of the six 科学技術開発ポイント
+                        ' The new value may not be lower than the sum of the seven 科学技術開発ポイント
                         ' entries already spent. Equal to that sum is allowed.
-                        If (合計数字 < (DirectCast(Me.Owner, MainForm).科学技術開発ポイント(0) + DirectCast(Me.Owner, MainForm).科学技術開発ポイント(1) + DirectCast(Me.Owner, MainForm).科学技術開発ポイント(2) + DirectCast(Me.Owner, MainForm).科学技術開発ポイント(3) + DirectCast(Me.Owner, MainForm).科学技術開発ポイント(4) + DirectCast(Me.Owner, MainForm).科学技術開発ポイント(5))) Then
+                        If (合計数字 < (DirectCast(Me.Owner, MainForm).科学技術開発ポイント(0) + DirectCast(Me.Owner, MainForm).科学技術開発ポイント(1) + DirectCast(Me.Owner, MainForm).科学技術開発ポイント(2) + DirectCast(Me.Owner, MainForm).科学技術開発ポイント(3) + DirectCast(Me.Owner, MainForm).科学技術開発ポイント(4) + DirectCast(Me.Owner, MainForm).科学技術開発ポイント(5) + DirectCast(Me.Owner, MainForm).科学技術開発ポイント(6))) Then
 
                             MsgBox("使用しているポイントの合計より小さくしないで")
 
