@@ -1,0 +1,149 @@
+Imports System.Reflection
+Imports System.Linq
+Imports System.Threading
+
+''' <summary>
+''' Runs a test against the real MainForm on its own UI thread, fires the controls' events as a user's click would,
+''' and answers the modal dialogs that the handlers open, from a timer on that thread.
+''' </summary>
+Public Module Ui
+    Private ReadOnly answers As New Queue(Of Action(Of Form))
+    Private ReadOnly answered As New List(Of Form)
+    Private timer As System.Windows.Forms.Timer
+    ''' <summary>The texts of the message boxes answered so far.</summary>
+    Public Messages As New List(Of String)
+
+    Public Sub Run(body As Action(Of MainForm))
+        Dim failure As Exception = Nothing
+        Dim t As New Thread(
+            Sub()
+                Try
+                    Using main As New MainForm()
+                        main.Show()
+                        Application.DoEvents()
+                        body(main)
+                        If answers.Count > 0 Then Throw New Exception(answers.Count & " dialog answers were not used")
+                    End Using
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    answers.Clear()
+                    answered.Clear()
+                    Messages.Clear()
+                    If timer IsNot Nothing Then timer.Dispose()
+                    timer = Nothing
+                End Try
+            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        t.Join()
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>Calls a control's protected On… method, as the control does when the user acts on it.</summary>
+    Public Sub Fire(target As Object, method As String, Optional args As EventArgs = Nothing)
+        Dim m As MethodInfo = target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+        Try
+            m.Invoke(target, New Object() {If(args, EventArgs.Empty)})
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Sub
+
+    Public Sub Click(target As Object)
+        Fire(target, "OnClick")
+    End Sub
+
+    Public Sub MouseClick(target As Control)
+        Fire(target, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+    End Sub
+
+    ''' <summary>Queues answers for the next modal dialogs, in the order they open.</summary>
+    Public Sub Answer(ParamArray actions() As Action(Of Form))
+        For Each a In actions
+            answers.Enqueue(a)
+        Next
+        If timer Is Nothing Then
+            timer = New System.Windows.Forms.Timer()
+            timer.Interval = 50
+            AddHandler timer.Tick, AddressOf Tick
+        End If
+        timer.Start()
+    End Sub
+
+    Private Sub Tick(sender As Object, e As EventArgs)
+        If answers.Count = 0 Then
+            timer.Stop()
+            Exit Sub
+        End If
+        For Each f As Form In Application.OpenForms
+            If f.Modal AndAlso f.Visible AndAlso Not answered.Contains(f) Then
+                answered.Add(f)
+                answers.Dequeue()(f)
+                Exit Sub
+            End If
+        Next
+    End Sub
+
+    Public Function Find(f As Control, name As String) As Control
+        Return f.Controls.Find(name, True).FirstOrDefault()
+    End Function
+
+    ''' <summary>Picks an item of the dialog's combo box and presses its OK button.</summary>
+    Public Function Choose(item As String, Optional combo As String = Nothing, Optional ok As String = "ＯＫ_Button") As Action(Of Form)
+        Return Sub(f)
+                   Dim box As ComboBox = If(combo Is Nothing, f.Controls.OfType(Of ComboBox)().First(), CType(Find(f, combo), ComboBox))
+                   box.SelectedIndex = box.Items.IndexOf(item)
+                   Click(Find(f, ok))
+               End Sub
+    End Function
+
+    ''' <summary>Moves the number dialog's slider to n and presses OK.</summary>
+    Public Function Number(n As Integer) As Action(Of Form)
+        Return Sub(f)
+                   Dim bar As TrackBar = CType(Find(f, "数値入力TrackBar"), TrackBar)
+                   bar.Value = n
+                   Fire(bar, "OnScroll")
+                   Click(Find(f, "数値入力ＯＫ_Button"))
+               End Sub
+    End Function
+
+    ''' <summary>Presses the named button of a dialog, and closes it if it is still open (a refusal then cancels).</summary>
+    Public Function Press(button As String) As Action(Of Form)
+        Return Sub(f)
+                   Click(Find(f, button))
+                   If f.Visible Then f.Close()
+               End Sub
+    End Function
+
+    ''' <summary>Closes a message box, keeping its text.</summary>
+    Public ReadOnly Property Ok As Action(Of Form)
+        Get
+            Return Sub(f)
+                       Dim field = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                       Messages.Add(If(field Is Nothing, f.Text, CStr(field.GetValue(f))))
+                       f.Close()
+                   End Sub
+        End Get
+    End Property
+
+    ''' <summary>Answers the file dialog with a full path, or cancels it when path is Nothing.</summary>
+    Public Function FileName(path As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim buttons = f.Controls.OfType(Of Button)()
+                   If path Is Nothing Then
+                       Click(buttons.First(Function(b) b.Text = "Cancel"))
+                   Else
+                       f.Controls.OfType(Of ComboBox)().Where(Function(c) c.GetType() Is GetType(ComboBox)).ElementAt(1).Text = path
+                       Click(buttons.First(Function(b) b.Text = "Open" OrElse b.Text = "Save"))
+                   End If
+               End Sub
+    End Function
+
+    Public Sub Dump(c As Control, Optional indent As String = "")
+        Console.WriteLine(indent & c.GetType().FullName & " name=" & c.Name & " text=" & c.Text)
+        For Each ch As Control In c.Controls
+            Dump(ch, indent & "  ")
+        Next
+    End Sub
+End Module
