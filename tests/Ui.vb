@@ -40,6 +40,25 @@ Public Module Ui
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
+    Public Function NewFolder() As String
+        Return IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
+    End Function
+
+    ''' <summary>File > Open on a save the generator wrote.</summary>
+    Public Sub Open(main As MainForm, save As SaveFile)
+        Answer(FileName(save.Write(NewFolder())))
+        Click(main.開くOToolStripMenuItem1)
+        Assert.True(main.TabControl1.Enabled)
+    End Sub
+
+    Public Function U16(main As MainForm, address As Integer) As Integer
+        Return main.SaveData(address) + 256 * main.SaveData(address + 1)
+    End Function
+
+    Public Function U32(main As MainForm, address As Integer) As Long
+        Return U16(main, address) + 65536L * U16(main, address + 2)
+    End Function
+
     ''' <summary>Calls a control's protected On… method, as the control does when the user acts on it.</summary>
     Public Sub Fire(target As Object, method As String, Optional args As EventArgs = Nothing)
         Dim m As MethodInfo = target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
@@ -89,22 +108,24 @@ Public Module Ui
         Return f.Controls.Find(name, True).FirstOrDefault()
     End Function
 
-    ''' <summary>Picks an item of the dialog's combo box and presses its OK button.</summary>
+    ''' <summary>Picks an item of the dialog's combo box and presses its OK button; a refused dialog is then closed.</summary>
     Public Function Choose(item As String, Optional combo As String = Nothing, Optional ok As String = "ＯＫ_Button") As Action(Of Form)
         Return Sub(f)
                    Dim box As ComboBox = If(combo Is Nothing, f.Controls.OfType(Of ComboBox)().First(), CType(Find(f, combo), ComboBox))
                    box.SelectedIndex = box.Items.IndexOf(item)
                    Click(Find(f, ok))
+                   If f.Visible Then f.Close()
                End Sub
     End Function
 
-    ''' <summary>Moves the number dialog's slider to n and presses OK.</summary>
+    ''' <summary>Moves the number dialog's slider to n and presses OK; a refused dialog is then closed.</summary>
     Public Function Number(n As Integer) As Action(Of Form)
         Return Sub(f)
                    Dim bar As TrackBar = CType(Find(f, "数値入力TrackBar"), TrackBar)
                    bar.Value = n
                    Fire(bar, "OnScroll")
                    Click(Find(f, "数値入力ＯＫ_Button"))
+                   If f.Visible Then f.Close()
                End Sub
     End Function
 
@@ -139,11 +160,4 @@ Public Module Ui
                    End If
                End Sub
     End Function
-
-    Public Sub Dump(c As Control, Optional indent As String = "")
-        Console.WriteLine(indent & c.GetType().FullName & " name=" & c.Name & " text=" & c.Text)
-        For Each ch As Control In c.Controls
-            Dump(ch, indent & "  ")
-        Next
-    End Sub
 End Module
