@@ -16,8 +16,9 @@ Public Class SaveFile
         For i = 0 To 4
             Slots(90934 + 482 * i + 360)
         Next
-        For i = 0 To 29
+        For i = 0 To 14
             Slots(897136 + 256 * i + 132)
+            Slots(905476 + 256 * i + 132)
         Next
     End Sub
 

@@ -2,6 +2,8 @@ Imports System.Reflection
 Imports System.Linq
 Imports System.Threading
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs a test against the real MainForm on its own UI thread, fires the controls' events as a user's click would,
 ''' and answers the modal dialogs that the handlers open, from a timer on that thread.
@@ -12,17 +14,23 @@ Public Module Ui
     Private timer As System.Windows.Forms.Timer
     ''' <summary>The texts of the message boxes answered so far.</summary>
     Public Messages As New List(Of String)
+    Private ReadOnly Unexpected As New List(Of String)
 
     Public Sub Run(body As Action(Of MainForm))
         Dim failure As Exception = Nothing
         Dim t As New Thread(
             Sub()
                 Try
+                    timer = New System.Windows.Forms.Timer()
+                    timer.Interval = 50
+                    AddHandler timer.Tick, AddressOf Tick
+                    timer.Start()
                     Using main As New MainForm()
                         main.Show()
                         Application.DoEvents()
                         body(main)
                         If answers.Count > 0 Then Throw New Exception(answers.Count & " dialog answers were not used")
+                        If Unexpected.Count > 0 Then Throw New Exception("Unexpected dialog: " & String.Join(" / ", Unexpected))
                     End Using
                 Catch ex As Exception
                     failure = ex
@@ -30,6 +38,7 @@ Public Module Ui
                     answers.Clear()
                     answered.Clear()
                     Messages.Clear()
+                    Unexpected.Clear()
                     If timer IsNot Nothing Then timer.Dispose()
                     timer = Nothing
                 End Try
@@ -82,23 +91,29 @@ Public Module Ui
         For Each a In actions
             answers.Enqueue(a)
         Next
-        If timer Is Nothing Then
-            timer = New System.Windows.Forms.Timer()
-            timer.Interval = 50
-            AddHandler timer.Tick, AddressOf Tick
-        End If
-        timer.Start()
     End Sub
 
     Private Sub Tick(sender As Object, e As EventArgs)
-        If answers.Count = 0 Then
-            timer.Stop()
-            Exit Sub
-        End If
         For Each f As Form In Application.OpenForms
             If f.Modal AndAlso f.Visible AndAlso Not answered.Contains(f) Then
                 answered.Add(f)
-                answers.Dequeue()(f)
+                If answers.Count > 0 Then
+                    ' Posted, so that the timer is free to answer a dialog that this answer opens in turn.
+                    Dim action = answers.Dequeue()
+                    f.BeginInvoke(New MethodInvoker(
+                        Sub()
+                            Try
+                                action(f)
+                            Catch ex As Exception
+                                Unexpected.Add(ex.Message)
+                                f.Close()
+                            End Try
+                        End Sub))
+                Else
+                    ' A dialog nobody expected is closed, so the test fails instead of hanging.
+                    Ok.Invoke(f)
+                    Unexpected.Add(Messages.Last())
+                End If
                 Exit Sub
             End If
         Next
