@@ -35,6 +35,10 @@ Public Module Ui
                 Catch ex As Exception
                     failure = ex
                 Finally
+                    ' Disposed here, on their own thread; Mono's finalizer fails on a dialog that still has an owner.
+                    For Each f In answered
+                        f.Dispose()
+                    Next
                     answers.Clear()
                     answered.Clear()
                     Messages.Clear()
