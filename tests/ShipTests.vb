@@ -65,6 +65,11 @@ Public Class ShipTests
                 Assert.Equal("40", main.艦艇性能変更TextBox12.Text)
                 Assert.Equal(before, main.SaveData)
                 Assert.True(main.艦艇性能変更ComboBox1.Enabled)
+
+                ' Coming back to the tab shows no class until one is chosen.
+                main.TabControl1.SelectedIndex = 0
+                main.TabControl1.SelectedIndex = 5
+                Assert.Equal("", main.艦艇性能変更TextBox0.Text)
             End Sub)
     End Sub
 
