@@ -366,13 +366,14 @@ Partial Public Class MainForm
 
     ''' <summary>
     ''' Apply. Build speed and the same-class switch are written whenever the change flag is set,
-    ''' even with no class selected. Class values are written only when a class is selected.
+    ''' even with no class selected, and the switch is read again as its new initial state. Class values are written only when a class is selected.
     ''' </summary>
     Private Sub 艦艇性能変更Button0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 艦艇性能変更Button0.Click
         航空機性能変更メッセージTextBox.Text = ""
         If 艦艇性能変更表示数値変更フラッグ = 1 Then
             艦船建造速度データ変更()
             同型艦クラス建造スイッチデータ変更()
+            同型艦クラス建造スイッチ初期設定()
         End If
         If 艦艇性能変更ComboBox1.SelectedIndex <> -1 Then
             If 艦艇性能変更表示数値変更フラッグ = 1 Then

@@ -606,6 +606,9 @@ Partial Public Class MainForm
         根拠地メッセージTextBox.Text = ""
 
         Call 根拠地整備バックカラー変更白()
+        根拠地ComboBox.Enabled = True
+        支配国識別フィルターCheckBox.Enabled = True
+        支配国名ComboBox.Enabled = True
         Call 根拠地整備画面文字クリア()
         Call 根拠地データセット()
         ' Runs last so the scouting pie is redrawn after the base data are reset.

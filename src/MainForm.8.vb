@@ -3,144 +3,142 @@ Partial Public Class MainForm
 
     Private Sub 爆撃機練度１TextBox_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BomberProficiency1TextBox.MouseEnter
         ' The color is saved before the highlight so MouseLeave can put it back. This one variable
-        ' serves every box, which works only because the pointer is over one box at a time. A
-        ' MouseLeave with no MouseEnter on the same box before it would apply the color saved for
-        ' another box.
+        ' serves every box, so MouseLeave puts it back only over the highlight.
         TextBoxバックカラー1 = Me.BomberProficiency1TextBox.BackColor
         Me.BomberProficiency1TextBox.BackColor = Color.GreenYellow
 
     End Sub
 #Region "カラーリセット"
     ''' <summary>
-    ''' Each handler in this region restores the color saved by the most recent MouseEnter. The
-    ''' color is not kept per box.
+    ''' Each handler in this region restores the color saved by the most recent MouseEnter, but only
+    ''' over what the box's own MouseEnter painted, so the red of an edit stays until 決定 or キャンセル.
     ''' </summary>
     Private Sub 飛行場TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 飛行場TextBox.MouseLeave
-        飛行場TextBox.BackColor = TextBoxバックカラー1
+        If 飛行場TextBox.BackColor = Color.GreenYellow Then 飛行場TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 平地TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 平地TextBox.MouseLeave
-        平地TextBox.BackColor = TextBoxバックカラー1
+        If 平地TextBox.BackColor = Color.GreenYellow Then 平地TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     ''' <summary>
     ''' Clearing the message on leave removes the prompt that a click on this box may have written.
     ''' </summary>
     Private Sub 泊地TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 泊地TextBox.MouseLeave
-        泊地TextBox.BackColor = TextBoxバックカラー1
+        If 泊地TextBox.BackColor = Color.GreenYellow Or 泊地TextBox.Text = "なし" Then 泊地TextBox.BackColor = TextBoxバックカラー1
         根拠地メッセージTextBox.Text = ""
     End Sub
 
     Private Sub 防御施設TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 防御施設TextBox.MouseLeave
-        防御施設TextBox.BackColor = TextBoxバックカラー1
+        If 防御施設TextBox.BackColor = Color.GreenYellow Then 防御施設TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     ''' <summary>
     ''' Leaving also clears the message, including the refusal for 航空機工場, 造船所 or 運河 bases.
     ''' </summary>
     Private Sub 工場種類TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 工場種類TextBox.MouseLeave
-        工場種類TextBox.BackColor = TextBoxバックカラー1
+        If 工場種類TextBox.BackColor = Color.GreenYellow Or 工場種類TextBox.Text = "航空機工場" Or 工場種類TextBox.Text = "造船所" Or 工場種類TextBox.Text = "運河" Then 工場種類TextBox.BackColor = TextBoxバックカラー1
         根拠地メッセージTextBox.Text = ""
     End Sub
 
     Private Sub 工場最大能力TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 工場最大能力TextBox.MouseLeave
-        工場最大能力TextBox.BackColor = TextBoxバックカラー1
+        If 工場最大能力TextBox.BackColor = Color.GreenYellow Then 工場最大能力TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 工場現在能力TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 工場現在能力TextBox.MouseLeave
-        工場現在能力TextBox.BackColor = TextBoxバックカラー1
+        If 工場現在能力TextBox.BackColor = Color.GreenYellow Then 工場現在能力TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 資源種類TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 資源種類TextBox.MouseLeave
-        資源種類TextBox.BackColor = TextBoxバックカラー1
+        If 資源種類TextBox.BackColor = Color.GreenYellow Then 資源種類TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 資源生産TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 資源生産TextBox.MouseLeave
-        資源生産TextBox.BackColor = TextBoxバックカラー1
+        If 資源生産TextBox.BackColor = Color.GreenYellow Then 資源生産TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 食料TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 食料TextBox.MouseLeave
-        食料TextBox.BackColor = TextBoxバックカラー1
+        If 食料TextBox.BackColor = Color.GreenYellow Then 食料TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 原油TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 原油TextBox.MouseLeave
-        原油TextBox.BackColor = TextBoxバックカラー1
+        If 原油TextBox.BackColor = Color.GreenYellow Then 原油TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 鉄鉱石TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 鉄鉱石TextBox.MouseLeave
-        鉄鉱石TextBox.BackColor = TextBoxバックカラー1
+        If 鉄鉱石TextBox.BackColor = Color.GreenYellow Then 鉄鉱石TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub ボーキサイトTextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ボーキサイトTextBox.MouseLeave
-        ボーキサイトTextBox.BackColor = TextBoxバックカラー1
+        If ボーキサイトTextBox.BackColor = Color.GreenYellow Then ボーキサイトTextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 石炭TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 石炭TextBox.MouseLeave
-        石炭TextBox.BackColor = TextBoxバックカラー1
+        If 石炭TextBox.BackColor = Color.GreenYellow Then 石炭TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 弾薬TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 弾薬TextBox.MouseLeave
-        弾薬TextBox.BackColor = TextBoxバックカラー1
+        If 弾薬TextBox.BackColor = Color.GreenYellow Then 弾薬TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 重油TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 重油TextBox.MouseLeave
-        重油TextBox.BackColor = TextBoxバックカラー1
+        If 重油TextBox.BackColor = Color.GreenYellow Then 重油TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub ガソリンTextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ガソリンTextBox.MouseLeave
-        ガソリンTextBox.BackColor = TextBoxバックカラー1
+        If ガソリンTextBox.BackColor = Color.GreenYellow Then ガソリンTextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 鉄TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 鉄TextBox.MouseLeave
-        鉄TextBox.BackColor = TextBoxバックカラー1
+        If 鉄TextBox.BackColor = Color.GreenYellow Then 鉄TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub アルミTextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles アルミTextBox.MouseLeave
-        アルミTextBox.BackColor = TextBoxバックカラー1
+        If アルミTextBox.BackColor = Color.GreenYellow Then アルミTextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 戦闘部隊TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 戦闘部隊TextBox.MouseLeave
-        戦闘部隊TextBox.BackColor = TextBoxバックカラー1
+        If 戦闘部隊TextBox.BackColor = Color.GreenYellow Then 戦闘部隊TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 設営部隊TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 設営部隊TextBox.MouseLeave
-        設営部隊TextBox.BackColor = TextBoxバックカラー1
+        If 設営部隊TextBox.BackColor = Color.GreenYellow Then 設営部隊TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 整備部隊TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 整備部隊TextBox.MouseLeave
-        整備部隊TextBox.BackColor = TextBoxバックカラー1
+        If 整備部隊TextBox.BackColor = Color.GreenYellow Then 整備部隊TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 戦闘機練度４TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 戦闘機練度４TextBox.MouseLeave
-        戦闘機練度４TextBox.BackColor = TextBoxバックカラー1
+        If 戦闘機練度４TextBox.BackColor = Color.GreenYellow Then 戦闘機練度４TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 戦闘機練度３TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 戦闘機練度３TextBox.MouseLeave
-        戦闘機練度３TextBox.BackColor = TextBoxバックカラー1
+        If 戦闘機練度３TextBox.BackColor = Color.GreenYellow Then 戦闘機練度３TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 戦闘機練度２TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 戦闘機練度２TextBox.MouseLeave
-        戦闘機練度２TextBox.BackColor = TextBoxバックカラー1
+        If 戦闘機練度２TextBox.BackColor = Color.GreenYellow Then 戦闘機練度２TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 戦闘機練度１TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 戦闘機練度１TextBox.MouseLeave
-        戦闘機練度１TextBox.BackColor = TextBoxバックカラー1
+        If 戦闘機練度１TextBox.BackColor = Color.GreenYellow Then 戦闘機練度１TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 爆撃機練度４TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 爆撃機練度４TextBox.MouseLeave
-        爆撃機練度４TextBox.BackColor = TextBoxバックカラー1
+        If 爆撃機練度４TextBox.BackColor = Color.GreenYellow Then 爆撃機練度４TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 爆撃機練度３TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 爆撃機練度３TextBox.MouseLeave
-        爆撃機練度３TextBox.BackColor = TextBoxバックカラー1
+        If 爆撃機練度３TextBox.BackColor = Color.GreenYellow Then 爆撃機練度３TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 爆撃機練度２TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BomberProficiency2TextBox.MouseLeave
-        BomberProficiency2TextBox.BackColor = TextBoxバックカラー1
+        If BomberProficiency2TextBox.BackColor = Color.GreenYellow Then BomberProficiency2TextBox.BackColor = TextBoxバックカラー1
     End Sub
 
     Private Sub 爆撃機練度１TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BomberProficiency1TextBox.MouseLeave
-        BomberProficiency1TextBox.BackColor = TextBoxバックカラー1
+        If BomberProficiency1TextBox.BackColor = Color.GreenYellow Then BomberProficiency1TextBox.BackColor = TextBoxバックカラー1
     End Sub
 #End Region
 

@@ -70,6 +70,32 @@ Public Class BaseTests
     End Sub
 
     <Fact>
+    Public Sub AnEditStaysMarkedWhenThePointerLeavesLateAndAReloadUnlocksTheList()
+        Dim save As New SaveFile()
+        SetBase(save, 0, 0, 0)
+        Run(Sub(main)
+                Open(main, save)
+                main.根拠地ComboBox.SelectedIndex = 0
+                ' Mono's order: the box under the dialog gets its MouseLeave only after the edit.
+                Fire(main.弾薬TextBox, "OnMouseEnter")
+                Answer(Number(888))
+                MouseClick(main.弾薬TextBox)
+                Fire(main.重油TextBox, "OnMouseEnter")
+                Fire(main.重油TextBox, "OnMouseLeave")
+                Fire(main.弾薬TextBox, "OnMouseLeave")
+                Click(main.決定Button)
+                Assert.Equal(888L, U32(main, SaveFile.Base(0) + 322))
+
+                Answer(Number(9))
+                MouseClick(main.石炭TextBox)
+                Assert.False(main.根拠地ComboBox.Enabled)
+                Open(main, save)
+                Assert.True(main.根拠地ComboBox.Enabled)
+                Assert.True(main.支配国名ComboBox.Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ResourceDialogTurnsProductionOnAndOff()
         Dim save As New SaveFile()
         SetBase(save, 0, 0, 13)

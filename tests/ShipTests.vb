@@ -88,6 +88,22 @@ Public Class ShipTests
     End Sub
 
     <Fact>
+    Public Sub TheSameClassSwitchCanBeTurnedOffAfterItWasApplied()
+        Run(Sub(main)
+                Open(main, Ships())
+                main.TabControl1.SelectedIndex = 5
+                main.艦艇性能変更RadioButton0.Checked = True
+                main.艦艇性能変更ComboBox1.SelectedIndex = 0
+                main.艦艇性能変更CheckBox1.Checked = True
+                Click(main.艦艇性能変更Button0)
+                Assert.Equal(1, main.SaveData(951852))
+                main.艦艇性能変更CheckBox1.Checked = False
+                Click(main.艦艇性能変更Button0)
+                Assert.Equal(0, main.SaveData(951852))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SubmarineFieldsAreLockedUntilTheirMenuItemIsOn()
         Run(Sub(main)
                 Open(main, Ships())
