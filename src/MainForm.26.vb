@@ -366,7 +366,8 @@ Partial Public Class MainForm
 
     ''' <summary>
     ''' Apply. Build speed and the same-class switch are written whenever the change flag is set,
-    ''' even with no class selected, and the switch is read again as its new initial state. Class values are written only when a class is selected.
+    ''' even with no class selected, and the switch is then read again as its new initial state.
+    ''' Class values are written only when a class is selected.
     ''' </summary>
     Private Sub 艦艇性能変更Button0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 艦艇性能変更Button0.Click
         航空機性能変更メッセージTextBox.Text = ""

@@ -11,7 +11,8 @@ Partial Public Class MainForm
 #Region "カラーリセット"
     ''' <summary>
     ''' Each handler in this region restores the color saved by the most recent MouseEnter, but only
-    ''' over what the box's own MouseEnter painted, so the red of an edit stays until 決定 or キャンセル.
+    ''' over what the box's own MouseEnter painted, so the red of an edit stays until 決定 or
+    ''' キャンセル.
     ''' </summary>
     Private Sub 飛行場TextBox_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 飛行場TextBox.MouseLeave
         If 飛行場TextBox.BackColor = Color.GreenYellow Then 飛行場TextBox.BackColor = TextBoxバックカラー1
