@@ -8,6 +8,8 @@ Public Class 工場選択フォームver003
 
     Public 入力以前の文字 As String
     Dim senntaku As Integer = 0
+    Dim 選択文字 As String
+    Dim 選択数字 As Integer = 0
 
     Private Sub 工場選択フォームver002_Load(sender As Object, e As EventArgs) Handles Me.Load
 
@@ -43,23 +45,23 @@ Public Class 工場選択フォームver003
 
 
         With CType(Owner, MainForm)
-            .入力文字 = 工場選択ComboBox.Text
+            選択文字 = 工場選択ComboBox.Text
 
             senntaku = 1
 
             If num = 0 Then
-                .入力数字 = 0
+                選択数字 = 0
             ElseIf num = 1 Then
-                .入力数字 = 1
+                選択数字 = 1
             ElseIf num = 2 Then
-                .入力数字 = 2
+                選択数字 = 2
             ElseIf num = 3 Then
-                .入力数字 = 3
+                選択数字 = 3
             ElseIf num = 4 Then
-                .入力数字 = 4
+                選択数字 = 4
             ElseIf num = 5 Then
                 ' Items 0–4 map to the same code, but item 5 maps to 6; code 5 is never produced.
-                .入力数字 = 6
+                選択数字 = 6
             End If
         End With
 
@@ -86,6 +88,9 @@ Public Class 工場選択フォームver003
                 MsgBox("以前と変わらない")
                 Exit Sub
             End If
+
+            .入力文字 = 選択文字
+            .入力数字 = 選択数字
 
 
             ' ナシカラあり is 1 for none→factory and 2 for factory→none. It stays 0 when one factory
