@@ -179,8 +179,8 @@ Partial Public Class MainForm
         Do
             j = 0
             Do
-                科学技術開発データ(i, 1) = 0
-                科学技術開発データ入力値(j, 1) = 0
+                科学技術開発データ(i, j) = 0
+                科学技術開発データ入力値(i, j) = 0
                 j = j + 1
             Loop Until j > 1
             i = i + 1
