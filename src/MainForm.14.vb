@@ -122,7 +122,7 @@ Partial Public Class MainForm
     ''' present, and exactly 81 files match. Any other case sets it to 0.
     ''' </summary>
     Private Sub 航空機シルエットデータ確認()
-        Dim info As New IO.DirectoryInfo(自身のパス)
+        Dim info As New IO.DirectoryInfo(自身のパス & "\航空機シルエット")
         Dim fdata As Integer
 
         ' Dir returns the bare folder name when the folder exists, which is what the next line
@@ -134,10 +134,10 @@ Partial Public Class MainForm
 
             Dim arr As New ArrayList()
 
-            ' This search covers all of 自身のパス and its subfolders, not just the silhouette folder.
-            ' Any other file whose name starts with 航空機 raises the count, and so does a copy in a
-            ' second folder. Either one makes the 81 test fail.
-            For Each f As IO.FileInfo In info.GetFiles("航空機*", System.IO.SearchOption.AllDirectories)
+            ' This search covers only the silhouette folder itself, not its subfolders.
+            ' Any other file there whose name starts with 航空機 raises the count and makes the
+            ' 81 test fail.
+            For Each f As IO.FileInfo In info.GetFiles("航空機*", System.IO.SearchOption.TopDirectoryOnly)
                 'ArrayListに追加
                 arr.Add(System.IO.Path.GetFileName(f.FullName))
 
