@@ -15,16 +15,16 @@ Partial Public Class MainForm
             If 航空機性能変更軍フィルターチェック = 1 Then
                 If 航空機性能変更軍ComboBox.SelectedIndex <> -1 Then
                     If 航空機性能変更軍ComboBox.SelectedIndex = 0 Then
-                        Call 航空機機種セット(1)
                         航空機性能変更航空機名称ComboBox.Items.Clear()
                         航空機性能変更機種ComboBox.Items.Clear()
+                        Call 航空機機種セット(1)
                         航空機性能変更軍ComboBox.ResetText()
                         航空機性能変更機種ComboBox.ResetText()
                         航空機性能変更航空機名称ComboBox.ResetText()
                     Else
-                        Call 航空機機種セット(2)
                         航空機性能変更航空機名称ComboBox.Items.Clear()
                         航空機性能変更機種ComboBox.Items.Clear()
+                        Call 航空機機種セット(2)
                         航空機性能変更軍ComboBox.ResetText()
                         航空機性能変更機種ComboBox.ResetText()
                         航空機性能変更航空機名称ComboBox.ResetText()
@@ -160,7 +160,11 @@ Partial Public Class MainForm
             ' Image.FromFile throws if the file does not exist, and it keeps the file locked while
             ' the image is in use.
             If 航空機シルエットデータ確認フラッグ = 1 Then
+                Dim 以前の画像 As Image = 航空機性能変更PictureBox.BackgroundImage
                 航空機性能変更PictureBox.BackgroundImage = Image.FromFile(自身のパス & "\航空機シルエット\航空機" & 航空機名インデックスバッファ(2, 航空機名コンボＮｏ) & ".jpg")
+                If 以前の画像 IsNot Nothing Then
+                    以前の画像.Dispose()
+                End If
             End If
         End If
     End Sub
