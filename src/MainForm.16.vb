@@ -45,6 +45,7 @@ Partial Public Class MainForm
                 航空機性能変更攻爆入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -76,6 +77,7 @@ Partial Public Class MainForm
                 航空機性能変更防戦入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -107,6 +109,7 @@ Partial Public Class MainForm
                 航空機性能変更防爆入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -138,6 +141,7 @@ Partial Public Class MainForm
                 移動爆弾入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -168,6 +172,7 @@ Partial Public Class MainForm
                 移動弾数入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -198,6 +203,7 @@ Partial Public Class MainForm
                 移動命中入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -230,6 +236,7 @@ Partial Public Class MainForm
                 移動航続距離入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -264,6 +271,7 @@ Partial Public Class MainForm
                 移動ガソリン入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -294,6 +302,7 @@ Partial Public Class MainForm
                 移動高々度性能入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -324,6 +333,7 @@ Partial Public Class MainForm
                 偵察爆弾入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -354,6 +364,7 @@ Partial Public Class MainForm
                 偵察弾数入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -384,6 +395,7 @@ Partial Public Class MainForm
                 偵察命中入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -414,6 +426,7 @@ Partial Public Class MainForm
                 偵察航続距離入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -448,6 +461,7 @@ Partial Public Class MainForm
                 偵察ガソリン入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -478,6 +492,7 @@ Partial Public Class MainForm
                 偵察高々度性能入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -508,6 +523,7 @@ Partial Public Class MainForm
                 装備１爆弾入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -538,6 +554,7 @@ Partial Public Class MainForm
                 装備１弾数入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -568,6 +585,7 @@ Partial Public Class MainForm
                 装備１命中入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -598,6 +616,7 @@ Partial Public Class MainForm
                 装備１航続距離入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -630,6 +649,7 @@ Partial Public Class MainForm
                 装備１ガソリン入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -660,6 +680,7 @@ Partial Public Class MainForm
                 装備１高々度性能入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -690,6 +711,7 @@ Partial Public Class MainForm
                 装備２爆弾入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -720,6 +742,7 @@ Partial Public Class MainForm
                 装備２弾数入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -750,6 +773,7 @@ Partial Public Class MainForm
                 装備２命中入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -780,6 +804,7 @@ Partial Public Class MainForm
                 装備２航続距離入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 
@@ -814,6 +839,7 @@ Partial Public Class MainForm
                 装備２ガソリン入力値 = 入力数字
             End If
         End If
+        NewInputForm.Dispose()
         Exit Sub
     End Sub
 End Class
