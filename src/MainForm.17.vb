@@ -16,27 +16,28 @@ Partial Public Class MainForm
         End If
         ' Snapshot of the current value, used after the dialog to detect a real change.
         Dim 値保持 As Integer
-        Dim 数値入力フォーム As New 数値入力フォームver003
-        値保持 = 装備２高々度性能入力値
-        数値入力フォーム.Opener = Me
-        ' FormNumber is set on this form as well as passed to the dialog, so it reads 3 from here
-        ' on.
-        FormNumber = 3
-        数値入力フォーム.FormNumber = FormNumber
-        数値入力フォーム.ＭＡＸ入力数字 = 9
-        数値入力フォーム.入力以前の数値 = 装備２高々度性能入力値
-        数値入力フォーム.泊地無限フラッグ = 0
+        Using 数値入力フォーム As New 数値入力フォームver003
+            値保持 = 装備２高々度性能入力値
+            数値入力フォーム.Opener = Me
+            ' FormNumber is set on this form as well as passed to the dialog, so it reads 3 from here
+            ' on.
+            FormNumber = 3
+            数値入力フォーム.FormNumber = FormNumber
+            数値入力フォーム.ＭＡＸ入力数字 = 9
+            数値入力フォーム.入力以前の数値 = 装備２高々度性能入力値
+            数値入力フォーム.泊地無限フラッグ = 0
 
-        ' Cancel, or any result other than OK, leaves the field and its box as they were.
-        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            ' A value equal to the snapshot taken before the dialog opened leaves the box text,
-            ' its colour and 航空機性能変更受付拒否 untouched, so red marks only real changes.
-            If 入力数字 = 値保持 Then Exit Sub
-            航空機性能変更受付拒否()
-            装備２高々度性能TextBox.BackColor = Color.Red
-            装備２高々度性能TextBox.Text = 入力数字
-            装備２高々度性能入力値 = 入力数字
-        End If
+            ' Cancel, or any result other than OK, leaves the field and its box as they were.
+            If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                ' A value equal to the snapshot taken before the dialog opened leaves the box text,
+                ' its colour and 航空機性能変更受付拒否 untouched, so red marks only real changes.
+                If 入力数字 = 値保持 Then Exit Sub
+                航空機性能変更受付拒否()
+                装備２高々度性能TextBox.BackColor = Color.Red
+                装備２高々度性能TextBox.Text = 入力数字
+                装備２高々度性能入力値 = 入力数字
+            End If
+        End Using
 
     End Sub
 
@@ -50,22 +51,23 @@ Partial Public Class MainForm
             Exit Sub
         End If
         Dim 値保持 As Integer
-        Dim 数値入力フォーム As New 数値入力フォームver003
-        値保持 = 哨戒爆弾入力値
-        数値入力フォーム.Opener = Me
-        FormNumber = 3
-        数値入力フォーム.FormNumber = FormNumber
-        数値入力フォーム.ＭＡＸ入力数字 = 99
-        数値入力フォーム.入力以前の数値 = 哨戒爆弾入力値
-        数値入力フォーム.泊地無限フラッグ = 0
+        Using 数値入力フォーム As New 数値入力フォームver003
+            値保持 = 哨戒爆弾入力値
+            数値入力フォーム.Opener = Me
+            FormNumber = 3
+            数値入力フォーム.FormNumber = FormNumber
+            数値入力フォーム.ＭＡＸ入力数字 = 99
+            数値入力フォーム.入力以前の数値 = 哨戒爆弾入力値
+            数値入力フォーム.泊地無限フラッグ = 0
 
-        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            If 入力数字 = 値保持 Then Exit Sub
-            航空機性能変更受付拒否()
-            哨戒爆弾TextBox.BackColor = Color.Red
-            哨戒爆弾TextBox.Text = 入力数字
-            哨戒爆弾入力値 = 入力数字
-        End If
+            If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                If 入力数字 = 値保持 Then Exit Sub
+                航空機性能変更受付拒否()
+                哨戒爆弾TextBox.BackColor = Color.Red
+                哨戒爆弾TextBox.Text = 入力数字
+                哨戒爆弾入力値 = 入力数字
+            End If
+        End Using
 
     End Sub
 
@@ -79,22 +81,23 @@ Partial Public Class MainForm
             Exit Sub
         End If
         Dim 値保持 As Integer
-        Dim 数値入力フォーム As New 数値入力フォームver003
-        値保持 = 哨戒弾数入力値
-        数値入力フォーム.Opener = Me
-        FormNumber = 3
-        数値入力フォーム.FormNumber = FormNumber
-        数値入力フォーム.ＭＡＸ入力数字 = 99
-        数値入力フォーム.入力以前の数値 = 哨戒弾数入力値
-        数値入力フォーム.泊地無限フラッグ = 0
+        Using 数値入力フォーム As New 数値入力フォームver003
+            値保持 = 哨戒弾数入力値
+            数値入力フォーム.Opener = Me
+            FormNumber = 3
+            数値入力フォーム.FormNumber = FormNumber
+            数値入力フォーム.ＭＡＸ入力数字 = 99
+            数値入力フォーム.入力以前の数値 = 哨戒弾数入力値
+            数値入力フォーム.泊地無限フラッグ = 0
 
-        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            If 入力数字 = 値保持 Then Exit Sub
-            航空機性能変更受付拒否()
-            哨戒弾数TextBox.BackColor = Color.Red
-            哨戒弾数TextBox.Text = 入力数字
-            哨戒弾数入力値 = 入力数字
-        End If
+            If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                If 入力数字 = 値保持 Then Exit Sub
+                航空機性能変更受付拒否()
+                哨戒弾数TextBox.BackColor = Color.Red
+                哨戒弾数TextBox.Text = 入力数字
+                哨戒弾数入力値 = 入力数字
+            End If
+        End Using
 
     End Sub
 
@@ -108,22 +111,23 @@ Partial Public Class MainForm
             Exit Sub
         End If
         Dim 値保持 As Integer
-        Dim 数値入力フォーム As New 数値入力フォームver003
-        値保持 = 哨戒命中入力値
-        数値入力フォーム.Opener = Me
-        FormNumber = 3
-        数値入力フォーム.FormNumber = FormNumber
-        数値入力フォーム.ＭＡＸ入力数字 = 99
-        数値入力フォーム.入力以前の数値 = 哨戒命中入力値
-        数値入力フォーム.泊地無限フラッグ = 0
+        Using 数値入力フォーム As New 数値入力フォームver003
+            値保持 = 哨戒命中入力値
+            数値入力フォーム.Opener = Me
+            FormNumber = 3
+            数値入力フォーム.FormNumber = FormNumber
+            数値入力フォーム.ＭＡＸ入力数字 = 99
+            数値入力フォーム.入力以前の数値 = 哨戒命中入力値
+            数値入力フォーム.泊地無限フラッグ = 0
 
-        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            If 入力数字 = 値保持 Then Exit Sub
-            航空機性能変更受付拒否()
-            哨戒命中TextBox.BackColor = Color.Red
-            哨戒命中TextBox.Text = 入力数字
-            哨戒命中入力値 = 入力数字
-        End If
+            If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                If 入力数字 = 値保持 Then Exit Sub
+                航空機性能変更受付拒否()
+                哨戒命中TextBox.BackColor = Color.Red
+                哨戒命中TextBox.Text = 入力数字
+                哨戒命中入力値 = 入力数字
+            End If
+        End Using
 
     End Sub
 
@@ -137,22 +141,23 @@ Partial Public Class MainForm
             Exit Sub
         End If
         Dim 値保持 As Integer
-        Dim 数値入力フォーム As New 数値入力フォームver003
-        値保持 = 哨戒航続距離入力値
-        数値入力フォーム.Opener = Me
-        FormNumber = 3
-        数値入力フォーム.FormNumber = FormNumber
-        数値入力フォーム.ＭＡＸ入力数字 = 32767
-        数値入力フォーム.入力以前の数値 = 哨戒航続距離入力値
-        数値入力フォーム.泊地無限フラッグ = 0
+        Using 数値入力フォーム As New 数値入力フォームver003
+            値保持 = 哨戒航続距離入力値
+            数値入力フォーム.Opener = Me
+            FormNumber = 3
+            数値入力フォーム.FormNumber = FormNumber
+            数値入力フォーム.ＭＡＸ入力数字 = 32767
+            数値入力フォーム.入力以前の数値 = 哨戒航続距離入力値
+            数値入力フォーム.泊地無限フラッグ = 0
 
-        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            If 入力数字 = 値保持 Then Exit Sub
-            航空機性能変更受付拒否()
-            哨戒航続距離TextBox.BackColor = Color.Red
-            哨戒航続距離TextBox.Text = 入力数字
-            哨戒航続距離入力値 = 入力数字
-        End If
+            If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                If 入力数字 = 値保持 Then Exit Sub
+                航空機性能変更受付拒否()
+                哨戒航続距離TextBox.BackColor = Color.Red
+                哨戒航続距離TextBox.Text = 入力数字
+                哨戒航続距離入力値 = 入力数字
+            End If
+        End Using
 
     End Sub
 
@@ -167,23 +172,24 @@ Partial Public Class MainForm
             Exit Sub
         End If
         Dim 値保持 As Integer
-        Dim 数値入力フォーム As New 数値入力フォームver003
-        値保持 = 哨戒ガソリン入力値
-        数値入力フォーム.Opener = Me
-        FormNumber = 3
-        数値入力フォーム.FormNumber = FormNumber
-        数値入力フォーム.ＭＡＸ入力数字 = 99
-        数値入力フォーム.入力以前の数値 = 哨戒ガソリン入力値
-        数値入力フォーム.泊地無限フラッグ = 252
-        数値入力フォーム.他に伝えたい文字1 = "ガソリンの"
-        ' Same unchanged-value rule as the other fields.
-        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            If 入力数字 = 値保持 Then Exit Sub
-            航空機性能変更受付拒否()
-            哨戒ガソリンTextBox.BackColor = Color.Red
-            哨戒ガソリンTextBox.Text = 入力数字
-            哨戒ガソリン入力値 = 入力数字
-        End If
+        Using 数値入力フォーム As New 数値入力フォームver003
+            値保持 = 哨戒ガソリン入力値
+            数値入力フォーム.Opener = Me
+            FormNumber = 3
+            数値入力フォーム.FormNumber = FormNumber
+            数値入力フォーム.ＭＡＸ入力数字 = 99
+            数値入力フォーム.入力以前の数値 = 哨戒ガソリン入力値
+            数値入力フォーム.泊地無限フラッグ = 252
+            数値入力フォーム.他に伝えたい文字1 = "ガソリンの"
+            ' Same unchanged-value rule as the other fields.
+            If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                If 入力数字 = 値保持 Then Exit Sub
+                航空機性能変更受付拒否()
+                哨戒ガソリンTextBox.BackColor = Color.Red
+                哨戒ガソリンTextBox.Text = 入力数字
+                哨戒ガソリン入力値 = 入力数字
+            End If
+        End Using
 
     End Sub
 
@@ -197,22 +203,23 @@ Partial Public Class MainForm
             Exit Sub
         End If
         Dim 値保持 As Integer
-        Dim 数値入力フォーム As New 数値入力フォームver003
-        値保持 = 哨戒高々度性能入力値
-        数値入力フォーム.Opener = Me
-        FormNumber = 3
-        数値入力フォーム.FormNumber = FormNumber
-        数値入力フォーム.ＭＡＸ入力数字 = 9
-        数値入力フォーム.入力以前の数値 = 哨戒高々度性能入力値
-        数値入力フォーム.泊地無限フラッグ = 0
+        Using 数値入力フォーム As New 数値入力フォームver003
+            値保持 = 哨戒高々度性能入力値
+            数値入力フォーム.Opener = Me
+            FormNumber = 3
+            数値入力フォーム.FormNumber = FormNumber
+            数値入力フォーム.ＭＡＸ入力数字 = 9
+            数値入力フォーム.入力以前の数値 = 哨戒高々度性能入力値
+            数値入力フォーム.泊地無限フラッグ = 0
 
-        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            If 入力数字 = 値保持 Then Exit Sub
-            航空機性能変更受付拒否()
-            哨戒高々度性能TextBox.BackColor = Color.Red
-            哨戒高々度性能TextBox.Text = 入力数字
-            哨戒高々度性能入力値 = 入力数字
-        End If
+            If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                If 入力数字 = 値保持 Then Exit Sub
+                航空機性能変更受付拒否()
+                哨戒高々度性能TextBox.BackColor = Color.Red
+                哨戒高々度性能TextBox.Text = 入力数字
+                哨戒高々度性能入力値 = 入力数字
+            End If
+        End Using
 
     End Sub
 
@@ -227,22 +234,23 @@ Partial Public Class MainForm
             Exit Sub
         End If
         Dim 値保持 As Integer
-        Dim 数値入力フォーム As New 数値入力フォームver003
-        値保持 = 航空機性能変更必要完成度入力値
-        数値入力フォーム.Opener = Me
-        FormNumber = 3
-        数値入力フォーム.FormNumber = FormNumber
-        数値入力フォーム.ＭＡＸ入力数字 = 65535
-        数値入力フォーム.入力以前の数値 = 航空機性能変更必要完成度入力値
-        数値入力フォーム.泊地無限フラッグ = 0
+        Using 数値入力フォーム As New 数値入力フォームver003
+            値保持 = 航空機性能変更必要完成度入力値
+            数値入力フォーム.Opener = Me
+            FormNumber = 3
+            数値入力フォーム.FormNumber = FormNumber
+            数値入力フォーム.ＭＡＸ入力数字 = 65535
+            数値入力フォーム.入力以前の数値 = 航空機性能変更必要完成度入力値
+            数値入力フォーム.泊地無限フラッグ = 0
 
-        If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            If 入力数字 = 値保持 Then Exit Sub
-            航空機性能変更受付拒否()
-            航空機性能変更必要完成度TextBox.BackColor = Color.Red
-            航空機性能変更必要完成度TextBox.Text = 入力数字
-            航空機性能変更必要完成度入力値 = 入力数字
-        End If
+            If 数値入力フォーム.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                If 入力数字 = 値保持 Then Exit Sub
+                航空機性能変更受付拒否()
+                航空機性能変更必要完成度TextBox.BackColor = Color.Red
+                航空機性能変更必要完成度TextBox.Text = 入力数字
+                航空機性能変更必要完成度入力値 = 入力数字
+            End If
+        End Using
 
     End Sub
 #Region"ワイルド設定"
@@ -440,6 +448,7 @@ Partial Public Class MainForm
 
             End Select
         End If
+        数値入力フォーム.Dispose()
 
     End Sub
     ''' <summary>
@@ -578,6 +587,7 @@ Partial Public Class MainForm
                     哨戒高々度性能TextBox.Text = 高々度性能
             End Select
         End If
+        数値入力フォーム.Dispose()
 
     End Sub
 
