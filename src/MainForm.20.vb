@@ -369,16 +369,16 @@ Partial Public Class MainForm
             If 航空機整備軍フィルターチェック = 1 Then
                 If 航空機整備軍ComboBox.SelectedIndex <> -1 Then
                     If 航空機整備軍ComboBox.SelectedIndex = 0 Then
-                        Call 航空機整備機種セット2(1)
                         航空機整備航空機名ComboBox.Items.Clear()
                         航空機整備機種ComboBox.Items.Clear()
+                        Call 航空機整備機種セット2(1)
                         航空機整備軍ComboBox.ResetText()
                         航空機整備機種ComboBox.ResetText()
                         航空機整備航空機名ComboBox.ResetText()
                     Else
-                        Call 航空機整備機種セット2(2)
                         航空機整備航空機名ComboBox.Items.Clear()
                         航空機整備機種ComboBox.Items.Clear()
+                        Call 航空機整備機種セット2(2)
                         航空機整備軍ComboBox.ResetText()
                         航空機整備機種ComboBox.ResetText()
                         航空機整備航空機名ComboBox.ResetText()
