@@ -96,6 +96,7 @@ Partial Public Class MainForm
                 選択フェイズライン入力フラッグ = 0
 
             End If
+            dialog.Dispose()
 
         Else
 
@@ -182,6 +183,7 @@ Partial Public Class MainForm
                 選択フェイズライン入力フラッグ = 0
 
             End If
+            dialog.Dispose()
 
         Else
 
@@ -266,6 +268,7 @@ Partial Public Class MainForm
                 選択フェイズライン入力フラッグ = 0
 
             End If
+            dialog.Dispose()
 
         Else
 
