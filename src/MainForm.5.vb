@@ -52,7 +52,6 @@ Partial Public Class MainForm
 
 #Region "メニュー"
     Private Sub 開くOToolStripMenuItem1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 開くOToolStripMenuItem1.Click
-        目的ファイルオープン = 0
         ファイルサイズの差フラッグ = 0
         このデータは扱えないフラッグ = 0
         データ増加変動第1エリア = 0
@@ -74,6 +73,7 @@ Partial Public Class MainForm
             Dim cInfo As System.IO.FileInfo = New System.IO.FileInfo(OpenFd1.FileName)
 
             オープンファイルサイズ = CInt(cInfo.Length)
+            ファイルサイズの差 = 0
             ' A file smaller than オリジナルファイルサイズ is rejected. A larger one is accepted only if it
             ' grows in whole 16-byte steps, e.g. +48 passes and +50 is rejected.
             If オープンファイルサイズ <> オリジナルファイルサイズ Then
@@ -96,7 +96,6 @@ Partial Public Class MainForm
 
 
         If このデータは扱えないフラッグ = 0 Then
-            オープンファイル名 = OpenFd1.FileName
             Dim FileNameMOData As String
 
             Dim FileNameMNOData1 As String
@@ -104,7 +103,7 @@ Partial Public Class MainForm
 
             ' Only names of the form SAVExx.DAT are accepted: the last 10 characters must start
             ' with SAVE and end with .DAT.
-            FileNameMOData = Microsoft.VisualBasic.Right(オープンファイル名, 10)
+            FileNameMOData = Microsoft.VisualBasic.Right(OpenFd1.FileName, 10)
 
             FileNameMNOData1 = Microsoft.VisualBasic.Left(FileNameMOData, 4)
             FileNameMNOData2 = Microsoft.VisualBasic.Right(FileNameMOData, 4)
@@ -113,7 +112,9 @@ Partial Public Class MainForm
                 If FileNameMNOData2 = ".DAT" Then
                     ' SaveData is replaced before the scenario check. If the check fails,
                     ' 目的ファイルオープン stays 0, so neither save command will write it.
+                    オープンファイル名 = OpenFd1.FileName
                     SaveData = My.Computer.FileSystem.ReadAllBytes(オープンファイル名)
+                    目的ファイルオープン = 0
                     シナリオ名確認()
                     If 目的ファイルオープン = 1 Then
                         ファーストファイルオープン = 1
@@ -211,10 +212,14 @@ Partial Public Class MainForm
 
                 SaveDataMNOData1 = Microsoft.VisualBasic.Left(SaveDataMOData, 4)
                 SaveDataMNOData2 = Microsoft.VisualBasic.Right(SaveDataMOData, 4)
-                ' Only the extension is checked here, so any name ending in .DAT is written.
+                ' Only the extension is checked here, so any name ending in .DAT is written once a
+                ' file has been opened.
                 If SaveDataMNOData2 = ".DAT" Then
-
-                    My.Computer.FileSystem.WriteAllBytes(セーブファイル名, SaveData, False)
+                    If 目的ファイルオープン > 0 Then
+                        My.Computer.FileSystem.WriteAllBytes(セーブファイル名, SaveData, False)
+                    Else
+                        MsgBox("ファイルを開いていないので、セーブできるデータがありません")
+                    End If
                 Else
                     MsgBox("拡張子がＤＡＴではない")
                 End If
