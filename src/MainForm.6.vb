@@ -367,6 +367,10 @@ Partial Public Class MainForm
             g.DrawPie(myPen, x, y, width, height, sweepAngle, 30)
             sweepAngle = sweepAngle + 30
         Next uriotosi
+        myBrush2.Dispose()
+        myBrush.Dispose()
+        myPen.Dispose()
+        g.Dispose()
     End Sub
 
     Private Sub 根拠地索敵ラインPictureBox_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles 根拠地索敵ラインPictureBox.Paint
