@@ -176,6 +176,7 @@ Partial Public Class MainForm
                     飛行場入力値 = CUInt(入力数字)
                 End If
             End If
+            入力数値.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If
@@ -203,6 +204,7 @@ Partial Public Class MainForm
                     平地入力値 = CUInt(入力数字)
                 End If
             End If
+            入力数値.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If
@@ -242,6 +244,7 @@ Partial Public Class MainForm
                             入力数値.泊地無限フラッグ = 0
                         End If
                     End If
+                    入力数値.Dispose()
                 Case 1
             End Select
         Else
@@ -272,6 +275,7 @@ Partial Public Class MainForm
                     防御施設入力値 = CUInt(入力数字)
                 End If
             End If
+            入力数値.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If
@@ -354,6 +358,7 @@ Partial Public Class MainForm
                     工場最大能力入力値 = CUInt(入力数字)
                 End If
             End If
+            入力数値.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If
@@ -385,6 +390,7 @@ Partial Public Class MainForm
                         工場現在能力入力値 = CUInt(入力数字)
                     End If
                 End If
+                入力数値.Dispose()
             Else
             End If
         Else
@@ -458,6 +464,7 @@ Partial Public Class MainForm
                         資源生産入力値 = CUInt(入力数字)
                     End If
                 End If
+                入力数値.Dispose()
             Else
                 根拠地メッセージTextBox.Text = "資源はなし"
             End If
@@ -490,6 +497,7 @@ Partial Public Class MainForm
                     食料入力値 = CUInt(入力数字)
                 End If
             End If
+            入力数値.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If
@@ -514,6 +522,7 @@ Partial Public Class MainForm
                     原油入力値 = CUInt(入力数字)
                 End If
             End If
+            入力数値.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If
@@ -538,6 +547,7 @@ Partial Public Class MainForm
                     鉄鉱石入力値 = CUInt(入力数字)
                 End If
             End If
+            入力数値.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If
@@ -563,6 +573,7 @@ Partial Public Class MainForm
                     ボーキサイト入力値 = CUInt(入力数字)
                 End If
             End If
+            入力数値.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If
@@ -587,6 +598,7 @@ Partial Public Class MainForm
                     石炭入力値 = CUInt(入力数字)
                 End If
             End If
+            入力数値.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If
@@ -611,6 +623,7 @@ Partial Public Class MainForm
                     弾薬入力値 = CUInt(入力数字)
                 End If
             End If
+            入力数値.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If
