@@ -53,6 +53,7 @@ Partial Public Class MainForm
             End If
 
         End If
+        NewNumberForm.Dispose()
     End Sub
 
 
@@ -92,6 +93,7 @@ Partial Public Class MainForm
             End If
 
         End If
+        NewNumberForm.Dispose()
     End Sub
 
 
@@ -131,6 +133,7 @@ Partial Public Class MainForm
             End If
 
         End If
+        NewNumberForm.Dispose()
     End Sub
 
 
@@ -170,6 +173,7 @@ Partial Public Class MainForm
             End If
 
         End If
+        NewNumberForm.Dispose()
     End Sub
 
 
@@ -211,6 +215,7 @@ Partial Public Class MainForm
             End If
 
         End If
+        NewNumberForm.Dispose()
     End Sub
 
 
@@ -251,6 +256,7 @@ Partial Public Class MainForm
             End If
 
         End If
+        NewNumberForm.Dispose()
     End Sub
 
 
@@ -291,6 +297,7 @@ Partial Public Class MainForm
             End If
 
         End If
+        NewNumberForm.Dispose()
     End Sub
 
 
@@ -331,6 +338,7 @@ Partial Public Class MainForm
             End If
 
         End If
+        NewNumberForm.Dispose()
     End Sub
 
 
@@ -370,6 +378,7 @@ Partial Public Class MainForm
             End If
 
         End If
+        NewNumberForm.Dispose()
     End Sub
 
 
@@ -409,6 +418,7 @@ Partial Public Class MainForm
             End If
 
         End If
+        NewNumberForm.Dispose()
     End Sub
 
 
@@ -448,6 +458,7 @@ Partial Public Class MainForm
             End If
 
         End If
+        NewNumberForm.Dispose()
     End Sub
 
 
@@ -487,6 +498,7 @@ Partial Public Class MainForm
             End If
 
         End If
+        NewNumberForm.Dispose()
     End Sub
 
 
@@ -526,6 +538,7 @@ Partial Public Class MainForm
             End If
 
         End If
+        NewNumberForm.Dispose()
     End Sub
 
 
@@ -570,6 +583,7 @@ Partial Public Class MainForm
             End If
 
         End If
+        NewNumberForm.Dispose()
     End Sub
 
 
@@ -613,6 +627,7 @@ Partial Public Class MainForm
             End If
 
         End If
+        NewNumberForm.Dispose()
     End Sub
 
     '■■■■■■■■■■■■■■■■■
