@@ -332,6 +332,7 @@ Partial Public Class MainForm
                 科学技術開発表示数値変更フラッグ = 1
             End If
         End If
+        Form.Dispose()
     End Sub
 
     Private Sub 日本ＶＴヒューズTextBox_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 日本ＶＴヒューズTextBox.MouseClick
@@ -359,6 +360,7 @@ Partial Public Class MainForm
                 科学技術開発表示数値変更フラッグ = 1
             End If
         End If
+        Form.Dispose()
     End Sub
 
 
@@ -387,6 +389,7 @@ Partial Public Class MainForm
                 科学技術開発表示数値変更フラッグ = 1
             End If
         End If
+        Form.Dispose()
     End Sub
 
     Private Sub 日本液化石炭TextBox_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 日本液化石炭TextBox.MouseClick
@@ -414,6 +417,7 @@ Partial Public Class MainForm
                 科学技術開発表示数値変更フラッグ = 1
             End If
         End If
+        Form.Dispose()
     End Sub
 
     Private Sub 日本シュノーケルTextBox_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 日本シュノーケルTextBox.MouseClick
@@ -441,6 +445,7 @@ Partial Public Class MainForm
                 科学技術開発表示数値変更フラッグ = 1
             End If
         End If
+        Form.Dispose()
     End Sub
 
     Private Sub 日本ソナーTextBox_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 日本ソナーTextBox.MouseClick
@@ -468,6 +473,7 @@ Partial Public Class MainForm
                 科学技術開発表示数値変更フラッグ = 1
             End If
         End If
+        Form.Dispose()
     End Sub
 
     Private Sub 日本核兵器TextBox_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 日本核兵器TextBox.MouseClick
@@ -495,6 +501,7 @@ Partial Public Class MainForm
                 科学技術開発表示数値変更フラッグ = 1
             End If
         End If
+        Form.Dispose()
     End Sub
 
     ''' <summary>
@@ -526,6 +533,7 @@ Partial Public Class MainForm
                 科学技術開発表示数値変更フラッグ = 1
             End If
         End If
+        Form.Dispose()
     End Sub
 
 End Class

@@ -38,6 +38,7 @@ Partial Public Class MainForm
 
             End If
         End If
+        インスタンス.Dispose()
     End Sub
 
     ''' <summary>
@@ -68,6 +69,7 @@ Partial Public Class MainForm
 
             End If
         End If
+        インスタンス.Dispose()
     End Sub
 
     ''' <summary>
@@ -98,6 +100,7 @@ Partial Public Class MainForm
 
             End If
         End If
+        インスタンス.Dispose()
     End Sub
 
     ''' <summary>
@@ -128,6 +131,7 @@ Partial Public Class MainForm
 
             End If
         End If
+        インスタンス.Dispose()
     End Sub
 
     ''' <summary>
@@ -157,6 +161,7 @@ Partial Public Class MainForm
                 科学技術開発表示数値変更フラッグ = 1
             End If
         End If
+        インスタンス.Dispose()
     End Sub
 
     ''' <summary>
@@ -186,6 +191,7 @@ Partial Public Class MainForm
                 科学技術開発表示数値変更フラッグ = 1
             End If
         End If
+        インスタンス.Dispose()
     End Sub
 
     ''' <summary>
@@ -220,6 +226,7 @@ Partial Public Class MainForm
                 科学技術開発表示数値変更フラッグ = 1
             End If
         End If
+        インスタンス.Dispose()
     End Sub
 
     ''' <summary>
@@ -273,6 +280,7 @@ Partial Public Class MainForm
 
                 End If
             End If
+            インスタンス.Dispose()
         Else
             科学技術開発メッセージTextBox.Text = "割り振る技術ポイントがありません"
         End If
@@ -319,6 +327,7 @@ Partial Public Class MainForm
 
                 End If
             End If
+            インスタンス.Dispose()
         Else
             科学技術開発メッセージTextBox.Text = "割り振る技術ポイントがありません"
         End If
@@ -366,6 +375,7 @@ Partial Public Class MainForm
 
                 End If
             End If
+            インスタンス.Dispose()
         Else
             科学技術開発メッセージTextBox.Text = "割り振る技術ポイントがありません"
         End If
@@ -412,6 +422,7 @@ Partial Public Class MainForm
                     科学技術開発表示数値変更フラッグ = 1
                 End If
             End If
+            インスタンス.Dispose()
         Else
             科学技術開発メッセージTextBox.Text = "割り振る技術ポイントがありません"
         End If
@@ -458,6 +469,7 @@ Partial Public Class MainForm
                     科学技術開発表示数値変更フラッグ = 1
                 End If
             End If
+            インスタンス.Dispose()
         Else
             科学技術開発メッセージTextBox.Text = "割り振る技術ポイントがありません"
         End If
@@ -505,6 +517,7 @@ Partial Public Class MainForm
 
                 End If
             End If
+            インスタンス.Dispose()
         Else
             科学技術開発メッセージTextBox.Text = "割り振る技術ポイントがありません"
         End If
@@ -552,6 +565,7 @@ Partial Public Class MainForm
 
                 End If
             End If
+            インスタンス.Dispose()
         Else
             科学技術開発メッセージTextBox.Text = "割り振る技術ポイントがありません"
         End If

@@ -721,6 +721,7 @@ Partial Public Class MainForm
                     航空機性能変更速度入力値 = 入力数字
                 End If
             End If
+            Form.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
             Exit Sub
@@ -749,6 +750,7 @@ Partial Public Class MainForm
                     航空機性能変更鉄入力値 = 入力数字
                 End If
             End If
+            Form.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
             Exit Sub
@@ -776,6 +778,7 @@ Partial Public Class MainForm
                     航空機性能変更アルミ入力値 = 入力数字
                 End If
             End If
+            Form.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
             Exit Sub
@@ -803,6 +806,7 @@ Partial Public Class MainForm
                     航空機性能変更生産入力値 = 入力数字
                 End If
             End If
+            Form.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
             Exit Sub
@@ -830,6 +834,7 @@ Partial Public Class MainForm
                     航空機性能変更整備入力値 = 入力数字
                 End If
             End If
+            Form.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
             Exit Sub
@@ -858,6 +863,7 @@ Partial Public Class MainForm
                     航空機性能変更攻戦入力値 = 入力数字
                 End If
             End If
+            Form.Dispose()
         Else
             航空機性能変更メッセージTextBox.Text = "航空機を選んでいませんよ"
             Exit Sub

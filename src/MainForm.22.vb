@@ -648,6 +648,7 @@ Partial Public Class MainForm
                 選択フェイズライン入力フラッグ = 0
 
             End If
+            フォーム.Dispose()
 
         Else
             航空機整備メッセージTextBox.Text = "ラインが満杯で入力できません"
@@ -730,6 +731,7 @@ Partial Public Class MainForm
                 選択フェイズライン入力フラッグ = 0
 
             End If
+            フォーム.Dispose()
 
         Else
             航空機整備メッセージTextBox.Text = "ラインが満杯で入力できません"
@@ -809,6 +811,7 @@ Partial Public Class MainForm
                 選択フェイズライン入力フラッグ = 0
 
             End If
+            フォーム.Dispose()
 
         Else
             航空機整備メッセージTextBox.Text = "ラインが満杯で入力できません"

@@ -355,6 +355,7 @@ Partial Public Class MainForm
                     選択航空機ライン入力フラッグ = 0
 
                 End If
+                dialog.Dispose()
 
             End If
 
@@ -519,6 +520,7 @@ Partial Public Class MainForm
                                 選択航空機ライン入力フラッグ = 0
 
                             End If
+                            dialog.Dispose()
 
                         Else
 
@@ -654,6 +656,7 @@ Partial Public Class MainForm
                         選択航空機ライン入力フラッグ = 0
 
                     End If
+                    dialog.Dispose()
 
                 Else
 
@@ -748,6 +751,7 @@ Partial Public Class MainForm
                 航空機整備バッファライン(10, CursorY) = 1
 
             End If
+            dialog.Dispose()
         Else
 
             航空機整備メッセージTextBox.Text = "破棄する航空機はありません"

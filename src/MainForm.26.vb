@@ -41,6 +41,7 @@ Partial Public Class MainForm
                     ' unchanged value returns here before the field is marked red or 艦艇性能変更受付拒否 is
                     ' called.
                     If 入力数字 = a Then
+                        f5.Dispose()
                         Exit Sub
                     End If
                     艦艇性能変更受付拒否()
@@ -50,6 +51,7 @@ Partial Public Class MainForm
                     艦艇性能変更魚雷対潜入力値 = 艦艇性能変更魚雷対潜入力値 And &HE1FF
                     艦艇性能変更魚雷対潜入力値 = 艦艇性能変更魚雷対潜入力値 Or 入力数字
                 End If
+                f5.Dispose()
             Else
                 艦艇性能変更TextBox16.Text = "クラス名を選んでいませんよ"
             End If
@@ -73,6 +75,7 @@ Partial Public Class MainForm
                     f5.泊地無限フラッグ = 0
                     If f5.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                         If 入力数字 = b Then
+                            f5.Dispose()
                             Exit Sub
                         End If
                         艦艇性能変更受付拒否()
@@ -82,6 +85,7 @@ Partial Public Class MainForm
                         艦艇性能変更対潜対空防入力値 = 艦艇性能変更対潜対空防入力値 And &HF3
                         艦艇性能変更対潜対空防入力値 = 艦艇性能変更対潜対空防入力値 Or 入力数字
                     End If
+                    f5.Dispose()
                 End If
             Else
                 艦艇性能変更TextBox16.Text = "クラス名を選んでいませんよ"
@@ -114,6 +118,7 @@ Partial Public Class MainForm
                 f5.泊地無限フラッグ = 0
                 If f5.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                     If 入力数字 = a Then
+                        f5.Dispose()
                         Exit Sub
                     End If
                     艦艇性能変更受付拒否()
@@ -123,6 +128,7 @@ Partial Public Class MainForm
                     艦艇性能変更魚雷対潜入力値 = 艦艇性能変更魚雷対潜入力値 And &HFE03
                     艦艇性能変更魚雷対潜入力値 = 艦艇性能変更魚雷対潜入力値 Or 入力数字
                 End If
+                f5.Dispose()
             Else
                 艦艇性能変更TextBox16.Text = "クラス名を選んでいませんよ"
             End If
@@ -141,6 +147,7 @@ Partial Public Class MainForm
                 f5.泊地無限フラッグ = 0
                 If f5.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                     If 入力数字 = b Then
+                        f5.Dispose()
                         Exit Sub
                     End If
                     艦艇性能変更受付拒否()
@@ -149,6 +156,7 @@ Partial Public Class MainForm
                     艦艇性能変更魚雷入力値 = 艦艇性能変更魚雷入力値 And &H80
                     艦艇性能変更魚雷入力値 = 艦艇性能変更魚雷入力値 Or 入力数字
                 End If
+                f5.Dispose()
             Else
                 艦艇性能変更TextBox16.Text = "クラス名を選んでいませんよ"
             End If
@@ -174,6 +182,7 @@ Partial Public Class MainForm
                 f5.泊地無限フラッグ = 0
                 If f5.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                     If 入力数字 = b Then
+                        f5.Dispose()
                         Exit Sub
                     End If
                     艦艇性能変更受付拒否()
@@ -181,6 +190,7 @@ Partial Public Class MainForm
                     艦艇性能変更TextBox12.Text = 入力数字
                     艦艇性能変更整備力入力値 = 入力数字
                 End If
+                f5.Dispose()
             Else
                 艦艇性能変更TextBox16.Text = "クラス名を選んでいませんよ"
             End If
@@ -196,6 +206,7 @@ Partial Public Class MainForm
                 f5.泊地無限フラッグ = 0
                 If f5.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                     If 入力数字 = b Then
+                        f5.Dispose()
                         Exit Sub
                     End If
                     艦艇性能変更受付拒否()
@@ -203,6 +214,7 @@ Partial Public Class MainForm
                     艦艇性能変更TextBox12.Text = 入力数字
                     艦艇性能変更整備力入力値 = 入力数字
                 End If
+                f5.Dispose()
             Else
                 艦艇性能変更TextBox16.Text = "クラス名を選んでいませんよ"
             End If
@@ -227,6 +239,7 @@ Partial Public Class MainForm
                 f5.泊地無限フラッグ = 0
                 If f5.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                     If 入力数字 = b Then
+                        f5.Dispose()
                         Exit Sub
                     End If
                     艦艇性能変更受付拒否()
@@ -234,6 +247,7 @@ Partial Public Class MainForm
                     艦艇性能変更TextBox13.Text = 入力数字
                     艦艇性能変更ガソリン入力値 = 入力数字
                 End If
+                f5.Dispose()
             Else
                 艦艇性能変更TextBox16.Text = "クラス名を選んでいませんよ"
             End If
@@ -249,6 +263,7 @@ Partial Public Class MainForm
                 f5.泊地無限フラッグ = 0
                 If f5.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                     If 入力数字 = b Then
+                        f5.Dispose()
                         Exit Sub
                     End If
                     艦艇性能変更受付拒否()
@@ -256,6 +271,7 @@ Partial Public Class MainForm
                     艦艇性能変更TextBox13.Text = 入力数字
                     艦艇性能変更ガソリン入力値 = 入力数字
                 End If
+                f5.Dispose()
             Else
                 艦艇性能変更TextBox16.Text = "クラス名を選んでいませんよ"
             End If
@@ -283,6 +299,7 @@ Partial Public Class MainForm
                 f5.泊地無限フラッグ = 0
                 If f5.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                     If 入力数字 = a Then
+                        f5.Dispose()
                         Exit Sub
                     End If
                     艦艇性能変更受付拒否()
@@ -292,6 +309,7 @@ Partial Public Class MainForm
                     艦艇性能変更魚雷対潜入力値 = 艦艇性能変更魚雷対潜入力値 And &H9FFF
                     艦艇性能変更魚雷対潜入力値 = 艦艇性能変更魚雷対潜入力値 Or 入力数字
                 End If
+                f5.Dispose()
             Else
                 艦艇性能変更TextBox16.Text = "クラス名を選んでいませんよ"
             End If
@@ -312,6 +330,7 @@ Partial Public Class MainForm
                 f5.泊地無限フラッグ = 0
                 If f5.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                     If 入力数字 = b Then
+                        f5.Dispose()
                         Exit Sub
                     End If
                     艦艇性能変更受付拒否()
@@ -329,6 +348,7 @@ Partial Public Class MainForm
                     艦艇性能変更航空機搭載機数1入力値 = 艦艇性能変更航空機搭載機数1入力値 And &H7F
                     艦艇性能変更航空機搭載機数1入力値 = 艦艇性能変更航空機搭載機数1入力値 Or a
                 End If
+                f5.Dispose()
             Else
                 艦艇性能変更TextBox16.Text = "クラス名を選んでいませんよ"
             End If
@@ -355,6 +375,7 @@ Partial Public Class MainForm
         f5.他に伝えたい文字1 = "艦船建造速度の"
         If f5.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             If 入力数字 = b Then
+                f5.Dispose()
                 Exit Sub
             End If
             艦艇性能変更TextBox19.BackColor = Color.Red
@@ -362,6 +383,7 @@ Partial Public Class MainForm
             艦艇性能変更TextBox19.Text = 入力数字
             艦艇性能変更艦船建造速度入力値 = 入力数字
         End If
+        f5.Dispose()
     End Sub
 
     ''' <summary>

@@ -366,6 +366,7 @@ Partial Public Class MainForm
             Else
                 '変更なし  Cancel
             End If
+            フォーム2.Dispose()
         Else
             航空機生産TextBox17.Text = "航空機生産地を選択してください"
         End If
@@ -415,6 +416,7 @@ Partial Public Class MainForm
             Else
                 '変更なし  Cancel
             End If
+            フォーム2.Dispose()
         Else
             航空機生産TextBox17.Text = "航空機生産地を選択してください"
         End If
@@ -463,6 +465,7 @@ Partial Public Class MainForm
             Else
                 '変更なし  Cancel
             End If
+            フォーム2.Dispose()
         Else
             航空機生産TextBox17.Text = "航空機生産地を選択してください"
         End If
@@ -512,6 +515,7 @@ Partial Public Class MainForm
             Else
                 '変更なし  Cancel
             End If
+            フォーム2.Dispose()
         Else
             航空機生産TextBox17.Text = "航空機生産地を選択してください"
         End If
@@ -713,12 +717,14 @@ Partial Public Class MainForm
                 フォーム0.他に伝えたい数値1 = 航空機生産地選択
                 フォーム0.入力以前の数値 = バッファ(1, ライン)
                 結果 = フォーム0.ShowDialog(Me)
+                フォーム0.Dispose()
             Case 1
                 Dim フォーム1 As New 航空機選択フォームver004()
                 フォーム1.Opener = Me
                 フォーム1.選択 = 航空機生産地選択
                 フォーム1.入力以前の数値 = バッファ(3, ライン)
                 結果 = フォーム1.ShowDialog(Me)
+                フォーム1.Dispose()
             Case Else
                 Dim フォーム2 As New 数値入力フォームver003()
                 フォーム2.Opener = Me
@@ -729,6 +735,7 @@ Partial Public Class MainForm
                 フォーム2.入力以前の数値 = バッファ(行, ライン)
                 フォーム2.泊地無限フラッグ = 6
                 結果 = フォーム2.ShowDialog(Me)
+                フォーム2.Dispose()
         End Select
         If 結果 = Windows.Forms.DialogResult.OK AndAlso 入力数字 <> バッファ(行, ライン) Then
             Call 航空機生産受付拒否()

@@ -326,6 +326,7 @@ Partial Public Class MainForm
                         End Select
                     End If
                 End If
+                工場入力値.Dispose()
             Else
                 ' The refusal names the blocking type, for example "造船所のある根拠地は工場を変更できません".
                 Dim 移動値 As String = Me.工場種類TextBox.Text
@@ -435,6 +436,7 @@ Partial Public Class MainForm
 
                 End If
             End If
+            資源入力値.Dispose()
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
         End If
