@@ -414,6 +414,7 @@ Partial Public Class MainForm
 
         Me.航空機性能変更必要完成度TextBox.BackColor = Color.White
 
+        Me.航空機性能変更pictureBox.BackgroundImage?.Dispose()
         Me.航空機性能変更pictureBox.BackgroundImage = Nothing
     End Sub
     ''' <summary>

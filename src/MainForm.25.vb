@@ -276,6 +276,7 @@ Partial Public Class MainForm
             TabPage6.Controls(Page1ControlName).Text = ""
             TabPage6.Controls(Page1ControlName).BackColor = Color.White
         Next
+        艦艇性能変更PictureBox.BackgroundImage?.Dispose()
         艦艇性能変更PictureBox.BackgroundImage = Nothing
     End Sub
 
