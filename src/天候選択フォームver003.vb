@@ -21,7 +21,6 @@ Public Class 天候選択フォームver003
             senntaku = 0
             Exit Sub
         End If
-        CType(Owner, MainForm).入力文字 = 天候選択ComboBox.Text
         senntaku = 1
     End Sub
 
@@ -39,6 +38,7 @@ Public Class 天候選択フォームver003
             MsgBox("以前と変わらない")
             Exit Sub
         End If
+        CType(Owner, MainForm).入力文字 = 天候選択ComboBox.Text
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub

@@ -24,10 +24,6 @@ Public Class 資源選択フォームver003
             senntaku = 0
             Exit Sub
         End If
-        With CType(Owner, MainForm)
-            .入力文字 = 資源選択ComboBox.Text
-            .入力数字 = 資源コード(資源選択ComboBox.SelectedIndex)
-        End With
         senntaku = 1
     End Sub
 
@@ -47,6 +43,8 @@ Public Class 資源選択フォームver003
         End If
         ' ナシカラあり is 1 for none→resource and 2 for resource→none. It stays 0 when one resource replaces another.
         With CType(Owner, MainForm)
+            .入力文字 = 資源選択ComboBox.Text
+            .入力数字 = 資源コード(資源選択ComboBox.SelectedIndex)
             If 入力以前の文字 = "なし" Then
                 .ナシカラあり = 1
             ElseIf 資源選択ComboBox.Text = "なし" Then
