@@ -39,6 +39,10 @@ Public Class MaintenanceTests
                 main.航空機整備軍CheckBox.Checked = True
                 main.航空機整備軍ComboBox.SelectedIndex = 1
                 Assert.Equal(33, main.航空機整備航空機名ComboBox.Items.Count)
+                ' With an army chosen, the type filter lists that army's six types.
+                main.航空機整備機種CheckBox.Checked = True
+                Assert.Equal(6, main.航空機整備機種ComboBox.Items.Count)
+                main.航空機整備機種CheckBox.Checked = False
                 main.航空機整備軍CheckBox.Checked = False
                 main.航空機整備機種CheckBox.Checked = True
                 main.航空機整備機種ComboBox.SelectedIndex = 0

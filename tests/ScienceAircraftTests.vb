@@ -130,6 +130,12 @@ Public Class ScienceAircraftTests
                 Click(main.航空機性能変更キャンセルButton)
                 Assert.Equal(before, main.SaveData)
                 Assert.Equal("0", main.哨戒命中TextBox.Text)
+
+                ' With a branch chosen, the type filter lists that branch's six types.
+                main.航空機性能変更軍フィルターCheckBox.Checked = True
+                main.航空機性能変更軍ComboBox.SelectedIndex = 1
+                main.航空機性能変更機種フィルターCheckBox.Checked = True
+                Assert.Equal(6, main.航空機性能変更機種ComboBox.Items.Count)
             End Sub)
     End Sub
 End Class
