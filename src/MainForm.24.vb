@@ -422,10 +422,6 @@ Partial Public Class MainForm
 
         Dim カードパス As Integer
 
-        Dim ルートパス As IO.DirectoryInfo
-        '対象のフォルダ
-        ルートパス = New System.IO.DirectoryInfo(自身のパス)
-
 
         ' Dir returns the bare name when the folder exists and an empty string when it does not,
         ' so the comparisons below test that all four folders are present.
@@ -444,10 +440,9 @@ Partial Public Class MainForm
                         'ファイル一覧取得
                         Dim 一覧 As New System.Collections.ArrayList
 
-                        ' GetFiles searches every folder under 自身のパス, not only 空母. It returns
-                        ' every file whose name starts with 空母, whatever its extension, so a file
-                        ' with the same name in two folders is counted twice.
-                        For Each s As System.IO.FileInfo In ルートパス.GetFiles("空母*", System.IO.SearchOption.AllDirectories)
+                        ' Each GetFiles searches only its own type's folder, not its subfolders. It
+                        ' returns every file whose name starts with the type, whatever its extension.
+                        For Each s As System.IO.FileInfo In New IO.DirectoryInfo(自身のパス + "\艦艇シルエット\空母").GetFiles("空母*", System.IO.SearchOption.TopDirectoryOnly)
                             一覧.Add(System.IO.Path.GetFileName(s.FullName))
                         Next
 
@@ -471,7 +466,7 @@ Partial Public Class MainForm
 
                         一覧.Clear()
 
-                        For Each s As System.IO.FileInfo In ルートパス.GetFiles("戦闘艦*", System.IO.SearchOption.AllDirectories)
+                        For Each s As System.IO.FileInfo In New IO.DirectoryInfo(自身のパス + "\艦艇シルエット\戦闘艦").GetFiles("戦闘艦*", System.IO.SearchOption.TopDirectoryOnly)
                             一覧.Add(System.IO.Path.GetFileName(s.FullName))
                         Next
 
@@ -489,7 +484,7 @@ Partial Public Class MainForm
 
                         一覧.Clear()
 
-                        For Each s As System.IO.FileInfo In ルートパス.GetFiles("潜水艦*", System.IO.SearchOption.AllDirectories)
+                        For Each s As System.IO.FileInfo In New IO.DirectoryInfo(自身のパス + "\艦艇シルエット\潜水艦").GetFiles("潜水艦*", System.IO.SearchOption.TopDirectoryOnly)
                             一覧.Add(System.IO.Path.GetFileName(s.FullName))
                         Next
 
@@ -510,7 +505,7 @@ Partial Public Class MainForm
 
                         一覧.Clear()
 
-                        For Each s As System.IO.FileInfo In ルートパス.GetFiles("商船*", System.IO.SearchOption.AllDirectories)
+                        For Each s As System.IO.FileInfo In New IO.DirectoryInfo(自身のパス + "\艦艇シルエット\商船").GetFiles("商船*", System.IO.SearchOption.TopDirectoryOnly)
                             一覧.Add(System.IO.Path.GetFileName(s.FullName))
                         Next
 
