@@ -290,12 +290,12 @@ Partial Public Class MainForm
             ' test is on the displayed text, so other wording for those types would let the picker
             ' open.
             If (Me.工場種類TextBox.Text <> "航空機工場") AndAlso (Me.工場種類TextBox.Text <> "造船所") AndAlso (Me.工場種類TextBox.Text <> "運河") Then
-                Dim 戻す文字 As String = CStr(工場種類入力値ストリング)
+                Dim 戻す文字 As String = 工場種類入力値ストリング
                 Dim 工場入力値 As New 工場選択フォームver003
                 工場入力値.Opener = Me
                 Me.FormNumber = 0
-                工場入力値.FormNumber = CInt(Me.FormNumber)
-                工場入力値.入力以前の文字 = CStr(工場種類入力値ストリング)
+                工場入力値.FormNumber = Me.FormNumber
+                工場入力値.入力以前の文字 = 工場種類入力値ストリング
                 If 工場入力値.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                     ' A change is detected on the text alone. If the text matches the old one,
                     ' 工場種類入力値 is not updated even when 入力数字 differs.
@@ -406,12 +406,12 @@ Partial Public Class MainForm
     Private Sub 資源種類TextBox_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles 資源種類TextBox.MouseClick
         根拠地メッセージTextBox.Text = ""
         If Me.根拠地ComboBox.SelectedIndex <> -1 Then
-            Dim 戻す文字 As String = CStr(資源種類入力値ストリング)
+            Dim 戻す文字 As String = 資源種類入力値ストリング
             Dim 資源入力値 As New 資源選択フォームver003
             資源入力値.Opener = Me
             Me.FormNumber = 0
-            資源入力値.FormNumber = CInt(Me.FormNumber)
-            資源入力値.入力以前の文字 = CStr(資源種類入力値ストリング)
+            資源入力値.FormNumber = Me.FormNumber
+            資源入力値.入力以前の文字 = 資源種類入力値ストリング
             If 資源入力値.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then '数値入力フォームメニューで何か操作して、フォームが返した値がOKだった場合の処理
                 If Me.入力文字 <> 戻す文字 Then
                     受付拒否()
