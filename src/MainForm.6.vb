@@ -307,7 +307,7 @@ Partial Public Class MainForm
 	End Sub
     Private Sub 根拠地索敵ライン表示()
         Dim データリード1バイト As Byte
-        Dim uriotosi As Integer
+        Dim slot As Integer
 
         ' Drawing goes straight to the control, so the Paint handler below calls this again after
         ' every repaint.
@@ -321,52 +321,52 @@ Partial Public Class MainForm
         Dim y As Integer = 1
         Dim width As Integer = 110
         Dim height As Integer = 110
-        ' startAngle is only the label number 0 to 11, naming 根拠地索敵ラインLabel0 to Label11. Each must
-        ' exist in TabPage1, or the BackColor assignment hits Nothing.
-        Dim startAngle As Integer = 0
-        ' sweepAngle is the start angle handed to FillPie, and the sweep is always 30. GDI+
+        ' labelNumber names 根拠地索敵ラインLabel0 to Label11. Each must exist in TabPage1, or the BackColor
+        ' assignment hits Nothing.
+        Dim labelNumber As Integer = 0
+        ' startAngle is handed to FillPie, and the sweep is always 30. GDI+
         ' measures clockwise from 3 o'clock, so 270 puts slot 0 at 12 o'clock. Slot i starts at
         ' (270 + 30i) mod 360, so slot 3 starts at 0 degrees.
-        Dim sweepAngle As Integer = 270
+        Dim startAngle As Integer = 270
 
         ' The first pass blanks all twelve sectors and labels so the slots of a previously shown
         ' base do not stay lit.
-        For uriotosi = 0 To 11
-            g.FillPie(myBrush, x, y, width, height, sweepAngle, 30)
-            Page1ControlName = "根拠地索敵ラインLabel" & startAngle
+        For slot = 0 To 11
+            g.FillPie(myBrush, x, y, width, height, startAngle, 30)
+            Page1ControlName = "根拠地索敵ラインLabel" & labelNumber
             TabPage1.Controls(Page1ControlName).BackColor = フォームバックカラー
-            startAngle = startAngle + 1
-            sweepAngle = sweepAngle + 30
-            If sweepAngle > 330 Then sweepAngle = 0
-        Next uriotosi
+            labelNumber = labelNumber + 1
+            startAngle = startAngle + 30
+            If startAngle > 330 Then startAngle = 0
+        Next slot
 
         Dim myBrush2 As System.Drawing.SolidBrush = New System.Drawing.SolidBrush(System.Drawing.Color.GreenYellow)
         If 根拠地ComboBox.SelectedIndex <> -1 Then
-            sweepAngle = 270
-            startAngle = 0
+            startAngle = 270
+            labelNumber = 0
             ' 各アドレスの設定 also calls 索敵ライン数 and leaves 根拠地索敵ライン holding the last record it walked. It
             ' is reloaded here for the selected base before drawing.
             Call 索敵ライン数(根拠地インデックス, 0)
 
-            For uriotosi = 0 To 11
-                データリード1バイト = 根拠地索敵ライン(uriotosi)
+            For slot = 0 To 11
+                データリード1バイト = 根拠地索敵ライン(slot)
                 If データリード1バイト = 1 Then
-                    g.FillPie(myBrush2, x, y, width, height, sweepAngle, 30)
-                    Page1ControlName = "根拠地索敵ラインLabel" & startAngle
+                    g.FillPie(myBrush2, x, y, width, height, startAngle, 30)
+                    Page1ControlName = "根拠地索敵ラインLabel" & labelNumber
                     TabPage1.Controls(Page1ControlName).BackColor = System.Drawing.Color.GreenYellow
                 End If
-                startAngle = startAngle + 1
-                sweepAngle = sweepAngle + 30
-                If sweepAngle > 330 Then sweepAngle = 0
-            Next uriotosi
+                labelNumber = labelNumber + 1
+                startAngle = startAngle + 30
+                If startAngle > 330 Then startAngle = 0
+            Next slot
         End If
         ' Outlines are drawn last so the fills do not cover them. All twelve are drawn whether or
         ' not a base is selected.
-        sweepAngle = 0
-        For uriotosi = 0 To 11
-            g.DrawPie(myPen, x, y, width, height, sweepAngle, 30)
-            sweepAngle = sweepAngle + 30
-        Next uriotosi
+        startAngle = 0
+        For slot = 0 To 11
+            g.DrawPie(myPen, x, y, width, height, startAngle, 30)
+            startAngle = startAngle + 30
+        Next slot
         myBrush2.Dispose()
         myBrush.Dispose()
         myPen.Dispose()
