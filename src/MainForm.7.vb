@@ -6,7 +6,7 @@ Partial Public Class MainForm
     Private Sub 根拠地データセット()
         Dim ObjankIndex As UInteger
         Dim index As Integer
-        Dim Debug2 As Integer
+        Dim 根拠地アドレス As Integer
         Dim MapSortNum As Integer
         Dim 根拠地Count As Integer
 
@@ -17,14 +17,14 @@ Partial Public Class MainForm
         根拠地メッセージTextBox.Text = ""
         根拠地ComboBox.ResetText()
         根拠地ComboBox.Items.Clear() ' クリア
-        Debug2 = 根拠地起点インデックス
+        根拠地アドレス = 根拠地起点インデックス
         If 支配国フィルターチェック = 1 Then
             If 支配国名ComboBox.SelectedIndex <> -1 Then
                 MapSortNum = 支配国名ComboBox.SelectedIndex
                 If 太平洋マップ = 0 Then
                     根拠地起点インデックス2 = 132 '太平洋マップ　132
                     For index = 0 To 根拠地起点インデックス2 - 1
-                        ObjankIndex = SaveData(Debug2 + 1) * 10 + MapSortNum
+                        ObjankIndex = SaveData(根拠地アドレス + 1) * 10 + MapSortNum
                         If ObjankIndex = 0 Or ObjankIndex = 21 Or ObjankIndex = 31 Or ObjankIndex = 42 Or ObjankIndex = 53 Or ObjankIndex = 64 Then
                             根拠地ComboBox.Items.Add(根拠地名太平洋マップ(index))
                             根拠地バッファ(0, 根拠地Count) = 根拠地名太平洋マップインデックス(0, index)
@@ -33,12 +33,12 @@ Partial Public Class MainForm
                             根拠地バッファ(3, 根拠地Count) = 根拠地名太平洋マップインデックス(3, index)
                             根拠地Count = 根拠地Count + 1
                         End If
-                        Debug2 = 根拠地名太平洋マップインデックス(3, index)
+                        根拠地アドレス = 根拠地名太平洋マップインデックス(3, index)
                     Next index
                 Else
                     根拠地起点インデックス2 = 34 '西海岸テストマップ　34
                     For index = 0 To 根拠地起点インデックス2 - 1
-                        ObjankIndex = SaveData(Debug2 + 1) * 10 + MapSortNum
+                        ObjankIndex = SaveData(根拠地アドレス + 1) * 10 + MapSortNum
                         If ObjankIndex = 0 Or ObjankIndex = 21 Or ObjankIndex = 31 Or ObjankIndex = 42 Or ObjankIndex = 53 Or ObjankIndex = 64 Then
                             根拠地ComboBox.Items.Add(根拠地名西海岸マップ(index))
                             根拠地バッファ(0, 根拠地Count) = 根拠地名西海岸マップインデックス(0, index)
@@ -47,7 +47,7 @@ Partial Public Class MainForm
                             根拠地バッファ(3, 根拠地Count) = 根拠地名西海岸マップインデックス(3, index)
                             根拠地Count = 根拠地Count + 1
                         End If
-                        Debug2 = 根拠地名西海岸マップインデックス(3, index)
+                        根拠地アドレス = 根拠地名西海岸マップインデックス(3, index)
                     Next index
                     If ObjankIndex = 0 Then
                         For index = 34 To 39
@@ -57,7 +57,7 @@ Partial Public Class MainForm
                             根拠地バッファ(2, 根拠地Count) = 根拠地名西海岸マップインデックス(2, index)
                             根拠地バッファ(3, 根拠地Count) = 根拠地名西海岸マップインデックス(3, index)
                             根拠地Count = 根拠地Count + 1
-                            Debug2 = 根拠地名西海岸マップインデックス(3, index)
+                            根拠地アドレス = 根拠地名西海岸マップインデックス(3, index)
                         Next index
                     End If
                 End If
@@ -74,7 +74,7 @@ Partial Public Class MainForm
                     根拠地バッファ(2, index) = 根拠地名太平洋マップインデックス(2, index)
                     根拠地バッファ(3, index) = 根拠地名太平洋マップインデックス(3, index)
                     根拠地Count = 根拠地Count + 1
-                    Debug2 = 根拠地名太平洋マップインデックス(3, index)
+                    根拠地アドレス = 根拠地名太平洋マップインデックス(3, index)
                 Next index
             Else
                 根拠地起点インデックス2 = 34 '西海岸テストマップ　34
@@ -85,7 +85,7 @@ Partial Public Class MainForm
                     根拠地バッファ(2, index) = 根拠地名西海岸マップインデックス(2, index)
                     根拠地バッファ(3, index) = 根拠地名西海岸マップインデックス(3, index)
                     根拠地Count = 根拠地Count + 1
-                    Debug2 = 根拠地名西海岸マップインデックス(3, index)
+                    根拠地アドレス = 根拠地名西海岸マップインデックス(3, index)
                 Next index
                 For index = 34 To 39 '　西海岸マップを追加
                     根拠地ComboBox.Items.Add(根拠地名西海岸マップ(index))
@@ -94,7 +94,7 @@ Partial Public Class MainForm
                     根拠地バッファ(2, 根拠地Count) = 根拠地名西海岸マップインデックス(2, index)
                     根拠地バッファ(3, 根拠地Count) = 根拠地名西海岸マップインデックス(3, index)
                     根拠地Count = 根拠地Count + 1
-                    Debug2 = 根拠地名西海岸マップインデックス(3, index)
+                    根拠地アドレス = 根拠地名西海岸マップインデックス(3, index)
                 Next index
             End If
         End If
@@ -584,13 +584,10 @@ Partial Public Class MainForm
         平地TextBox.BackColor = Color.GreenYellow
     End Sub
     Private Sub 泊地TextBox_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 泊地TextBox.MouseEnter
-        Dim Debug As String
-
         TextBoxバックカラー1 = 泊地TextBox.BackColor
         If 泊地TextBox.Text = "なし" Then
             泊地TextBox.BackColor = Color.Red
-            Debug = 根拠地ComboBox.Text
-            根拠地メッセージTextBox.Text = Debug + "に泊地はありません"
+            根拠地メッセージTextBox.Text = 根拠地ComboBox.Text + "に泊地はありません"
         Else
             根拠地メッセージTextBox.Text = ""
             泊地TextBox.BackColor = Color.GreenYellow
@@ -601,12 +598,10 @@ Partial Public Class MainForm
         防御施設TextBox.BackColor = Color.GreenYellow
     End Sub
     Private Sub 工場種類TextBox_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 工場種類TextBox.MouseEnter
-        Dim Debug As String
         TextBoxバックカラー1 = 工場種類TextBox.BackColor
         If 工場種類TextBox.Text = "航空機工場" Or 工場種類TextBox.Text = "造船所" Or 工場種類TextBox.Text = "運河" Then
             工場種類TextBox.BackColor = Color.Red
-            Debug = 工場種類TextBox.Text
-            根拠地メッセージTextBox.Text = Debug + "のある根拠地は工場を変更できません"
+            根拠地メッセージTextBox.Text = 工場種類TextBox.Text + "のある根拠地は工場を変更できません"
         Else
             根拠地メッセージTextBox.Text = ""
             工場種類TextBox.BackColor = Color.GreenYellow

@@ -329,8 +329,7 @@ Partial Public Class MainForm
                 工場入力値.Dispose()
             Else
                 ' The refusal names the blocking type, for example "造船所のある根拠地は工場を変更できません".
-                Dim 移動値 As String = Me.工場種類TextBox.Text
-                根拠地メッセージTextBox.Text = 移動値 & "のある根拠地は工場を変更できません"
+                根拠地メッセージTextBox.Text = Me.工場種類TextBox.Text & "のある根拠地は工場を変更できません"
             End If
         Else
             根拠地メッセージTextBox.Text = "根拠地を選んでください"
