@@ -130,7 +130,7 @@ Partial Public Class MainForm
         Dim d As String = Dir(自身のパス & "\航空機シルエット", FileAttribute.Directory)
 
         If d = "航空機シルエット" Then
-            Dim sr0 As Integer = 0
+            Dim 欠けたファイル As Integer = 0
 
             Dim arr As New ArrayList()
 
@@ -148,13 +148,13 @@ Partial Public Class MainForm
                 ' The number is not zero padded, so the file for 5 must be named 航空機5.jpg. The
                 ' match is on the exact file name.
                 If arr.Contains("航空機" & k & ".jpg") = False Then
-                    sr0 = 1
+                    欠けたファイル = 1
 
                     Exit For
                 End If
             Next
             arr.Clear()
-            If sr0 = 0 Then
+            If 欠けたファイル = 0 Then
                 ' 81 is the number of names 0 to 80 checked above, so no extra files are allowed.
                 If fdata = 81 Then
                     航空機シルエットデータ確認フラッグ = 1

@@ -708,8 +708,8 @@ Partial Public Class MainForm
             Form.入力以前の数値 = 航空機性能変更速度入力値
             Form.泊地無限フラッグ = 252
             Form.他に伝えたい文字1 = "速度の"
-            Dim こちらに代入する = Form.ShowDialog(Me)
-            If こちらに代入する = Windows.Forms.DialogResult.OK Then
+            Dim 結果 = Form.ShowDialog(Me)
+            If 結果 = Windows.Forms.DialogResult.OK Then
                 ' 表示前 is captured before ShowDialog, so the comparison is against the value shown
                 ' at the moment of the click.
                 If 入力数字 <> 表示前 Then
@@ -741,8 +741,8 @@ Partial Public Class MainForm
             Form.入力以前の数値 = 航空機性能変更鉄入力値
             Form.泊地無限フラッグ = 252
             Form.他に伝えたい文字1 = "鉄の"
-            Dim こちらに代入する = Form.ShowDialog(Me)
-            If こちらに代入する = Windows.Forms.DialogResult.OK Then
+            Dim 結果 = Form.ShowDialog(Me)
+            If 結果 = Windows.Forms.DialogResult.OK Then
                 If 入力数字 <> 表示前 Then
                     Call 航空機性能変更受付拒否()
                     航空機性能変更鉄TextBox.BackColor = Color.Red
@@ -769,8 +769,8 @@ Partial Public Class MainForm
             Form.入力以前の数値 = 航空機性能変更アルミ入力値
             Form.泊地無限フラッグ = 252
             Form.他に伝えたい文字1 = "アルミの"
-            Dim こちらに代入する = Form.ShowDialog(Me)
-            If こちらに代入する = Windows.Forms.DialogResult.OK Then
+            Dim 結果 = Form.ShowDialog(Me)
+            If 結果 = Windows.Forms.DialogResult.OK Then
                 If 入力数字 <> 表示前 Then
                     Call 航空機性能変更受付拒否()
                     航空機性能変更アルミTextBox.BackColor = Color.Red
@@ -797,8 +797,8 @@ Partial Public Class MainForm
             Form.入力以前の数値 = 航空機性能変更生産入力値
             Form.泊地無限フラッグ = 252
             Form.他に伝えたい文字1 = "生産の"
-            Dim こちらに代入する = Form.ShowDialog(Me)
-            If こちらに代入する = Windows.Forms.DialogResult.OK Then
+            Dim 結果 = Form.ShowDialog(Me)
+            If 結果 = Windows.Forms.DialogResult.OK Then
                 If 入力数字 <> 表示前 Then
                     Call 航空機性能変更受付拒否()
                     航空機性能変更生産TextBox.BackColor = Color.Red
@@ -825,8 +825,8 @@ Partial Public Class MainForm
             Form.入力以前の数値 = 航空機性能変更整備入力値
             Form.泊地無限フラッグ = 252
             Form.他に伝えたい文字1 = "整備の"
-            Dim こちらに代入する = Form.ShowDialog(Me)
-            If こちらに代入する = Windows.Forms.DialogResult.OK Then
+            Dim 結果 = Form.ShowDialog(Me)
+            If 結果 = Windows.Forms.DialogResult.OK Then
                 If 入力数字 <> 表示前 Then
                     Call 航空機性能変更受付拒否()
                     航空機性能変更整備TextBox.BackColor = Color.Red
@@ -854,8 +854,8 @@ Partial Public Class MainForm
             Form.ＭＡＸ入力数字 = 9
             Form.入力以前の数値 = 航空機性能変更攻戦入力値
             Form.泊地無限フラッグ = 0
-            Dim こちらに代入する = Form.ShowDialog(Me)
-            If こちらに代入する = Windows.Forms.DialogResult.OK Then
+            Dim 結果 = Form.ShowDialog(Me)
+            If 結果 = Windows.Forms.DialogResult.OK Then
                 If 入力数字 <> 表示前 Then
                     Call 航空機性能変更受付拒否()
                     航空機性能変更攻戦TextBox.BackColor = Color.Red
