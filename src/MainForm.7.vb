@@ -49,7 +49,7 @@ Partial Public Class MainForm
                         End If
                         根拠地アドレス = 根拠地名西海岸マップインデックス(3, index)
                     Next index
-                    If ObjankIndex = 0 Then
+                    If MapSortNum = 0 Then
                         For index = 34 To 39
                             根拠地ComboBox.Items.Add(根拠地名西海岸マップ(index))
                             根拠地バッファ(0, 根拠地Count) = 根拠地名西海岸マップインデックス(0, index)

@@ -66,6 +66,16 @@ Public Class BaseTests
                 Assert.Equal(before, main.SaveData)
                 Assert.Equal("2000", main.原油TextBox.Text)
                 Assert.True(main.根拠地ComboBox.Enabled)
+
+                ' West coast map: the Japan filter lists the six home bases after the 34 map bases,
+                ' whatever the owner of the last map base.
+                Dim west As New SaveFile("米本土爆撃戦")
+                west.U8(SaveFile.Base(33) + 1, 5)
+                Open(main, west)
+                main.支配国識別フィルターCheckBox.Checked = True
+                main.支配国名ComboBox.SelectedIndex = 0
+                Assert.Equal(39, main.根拠地ComboBox.Items.Count)
+                Assert.Equal("長崎", main.根拠地ComboBox.Items(38))
             End Sub)
     End Sub
 
